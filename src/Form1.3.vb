@@ -1,0 +1,318 @@
+#Region "命名空间"
+Imports Microsoft.Win32
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports System.Drawing.Color
+Imports ADOX
+Imports System.Drawing.Drawing2D
+Imports System.Math
+Imports System.IO.File
+Imports System.Reflection.Assembly
+Imports Sonic
+Imports IrisSkin2
+#End Region
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+    Private Sub Button1添加保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1添加保存.Click
+        Try
+            ' Every early exit hides the wait picture, so it never stays shown after a rejected
+            ' save.
+            If TextBox1添加_标题.Text.Trim() = "" Then
+                SB("不能为空", TextBox1添加_标题)
+                TextBox1添加_标题.Focus()
+                PictureBox1添加内容等待.Visible = False
+                Exit Sub
+            End If
+            If HtmlEditor1.BodyInnerText.Trim() = "" Then
+                Dim 气泡 As New ToolTip
+                气泡.IsBalloon = True
+                气泡.SetToolTip(HtmlEditor1, "你还没有输入内容哦")
+                气泡.Show("内容不能为空", HtmlEditor1, 1000)
+                CType(HtmlEditor1, Control).Focus()
+                PictureBox1添加内容等待.Visible = False
+                Exit Sub
+            End If
+
+            ' "添加新分类" is a placeholder item, not a real category. Saving under it is refused.
+            If ComboBox1添加分类.Text = "添加新分类" Then
+                Dim 气泡 As New ToolTip
+                气泡.IsBalloon = True
+                气泡.SetToolTip(ComboBox1添加分类, "分类不能为空,为了日志便于管待")
+                气泡.Show("分类不能为空", ComboBox1添加分类, 1000)
+                ComboBox1添加分类.Focus()
+                PictureBox1添加内容等待.Visible = False
+                Exit Sub
+            End If
+            If en Then
+                ' An unregistered copy over the decoded entry limit cannot save. Because the loop
+                ' always leaves j at 100, the registration dialog always opens.
+                If 日志总数 > CDbl(解密字符串("要升级试用期到", 生成密钥("次日志"))) And 已注册 = False Then
+                    MsgBox(解密字符串("软件未注册,共允许你写:", 生成密钥("一百篇日志!")) + vbNewLine + "未注册软件，禁止添加日志！" + vbNewLine + 解密字符串("请坚决支持王阳明软件项目,写出自己的系列软件,", 生成密钥("感谢您的使用！")))
+                    Dim j As Integer = 0
+                    For i = 0 To 100
+                        j = i
+                    Next
+                    If j = 100 Then
+                        Dim ss2 As New 程序注册
+                        ss2.ShowDialog()
+                    End If
+                    Exit Sub
+                End If
+            End If
+
+            Dim Strb As Boolean = False
+            Dim 分类名 As String = ""
+            Dim cccc As Integer = 0
+            Dim wwww As String = ""
+
+            ' Ticking the reminder overrides the first inserted value and builds a sentence from
+            ' the picker's date.
+            If CheckBox1添加日志提醒.Checked = True Then
+                cccc = 1
+                分类名 = "和家人的约定"
+                wwww = "我在" & DateTimePicker1添加日志提醒日期.Value & "和家人有个约定。"
+            End If
+
+
+            ' The entry is marked encrypted only when a password exists. A ticked box with no
+            ' password saves plain text.
+            If CheckBox添加日志加密.Checked = True And 日志密码 <> "" Then Strb = True
+            Dim wk As Integer = 0
+            For k = 0 To 50
+                wk = k
+            Next
+            PictureBox1添加内容等待.Visible = True
+
+            If en Then
+                ' A second limit check uses the grid row count. When it is over the limit, the
+                ' notice timer starts at 10 ms instead of saving.
+                If dgvInfo.RowCount > CDbl(解密字符串("要升级试用期到", 生成密钥("条"))) And 已注册 = False Then
+
+                    Timer4注册提示.Enabled = True
+                    Timer4注册提示.Interval = 10
+                Else
+
+                    Dim kdlx As Integer
+                    ' A positive return is used as the new entry's id, both for the content row
+                    ' and for the reminder grid.
+                    kdlx = x("insert into 图片日志 (标题,内容,分类,爬虫网址) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
+                    If kdlx > 0 Then
+                        ' Only a reminder whose year, month and hour equal the current ones goes
+                        ' into the live reminder grid. The day is not compared.
+                        If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Year = Now.Year And DateTimePicker1添加日志提醒日期.Value.Month = Now.Month And DateTimePicker1添加日志提醒日期.Value.Hour = Now.Hour Then 提醒日志表.Rows.Add(kdlx, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
+                        Dim je As String = HtmlEditor1.HTML
+                        If CheckBox1添加保存图片.Checked = True Then
+                            保存网络图片(HtmlEditor1.HTML)
+                            ' The web and local address lists are paired by index, so both must
+                            ' hold the same number of items in the same order.
+                            For i = 0 To ListBox1网络地址.Items.Count - 1
+                                je = je.Replace(ListBox1网络地址.Items(i).ToString(), ListBox1本地地址.Items(i).ToString())
+                            Next
+                        End If
+                        ' Encryption must come after the image swap: the URL replacement works on
+                        ' plain HTML and would find nothing in ciphertext. 日志密码 goes through 解密字符串
+                        ' before it is used as the key.
+                        If Strb Then je = 加密字符串(je, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
+                        Dim comm_Log As New OleDbConnection
+                        comm_Log.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
+                        comm_Log.Open()
+                        ' OLE DB parameters bind by position, so the AddWithValue calls must
+                        ' follow the order of the placeholders.
+                        Dim ch189 As New OleDbCommand("insert into 图片日志内容 (id,内容) values(@id,@内容)", comm_Log)
+                        ch189.Parameters.AddWithValue("@id", kdlx)
+                        ch189.Parameters.AddWithValue("@内容", je)
+                        ch189.ExecuteNonQuery()
+                        comm_Log.Close()
+                        ev("更新列表框数据", Nothing, 1)
+                        读取日志("")
+                        ' The inputs are cleared only after both inserts succeed. An exception
+                        ' leaves the title and text in place for another try.
+                        TextBox1添加_标题.Text = ""
+                        HtmlEditor1.BodyInnerText = ""
+                    End If
+
+                End If
+
+            Else
+                ' This branch runs when en is off and uses the 日志 tables. The steps are the same
+                ' as the 图片日志 branch.
+                Dim kdlxdf As Integer
+                kdlxdf = x("insert into 日志 (标题,内容,分类,爬虫网址) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
+                If kdlxdf > 0 Then
+                    If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Year = Now.Year And DateTimePicker1添加日志提醒日期.Value.Month = Now.Month And DateTimePicker1添加日志提醒日期.Value.Hour = Now.Hour Then 提醒日志表.Rows.Add(kdlxdf, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
+                    Dim jsdoo As String = HtmlEditor1.HTML
+                    If CheckBox1添加保存图片.Checked = True Then
+                        保存网络图片(HtmlEditor1.HTML)
+                        For i = 0 To ListBox1网络地址.Items.Count - 1
+                            jsdoo = jsdoo.Replace(ListBox1网络地址.Items(i).ToString(), ListBox1本地地址.Items(i).ToString())
+                        Next
+                    End If
+                    If Strb Then jsdoo = 加密字符串(jsdoo, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
+                    Dim comm_Log As New OleDbConnection
+                    comm_Log.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
+                    comm_Log.Open()
+                    Dim ch1789 As New OleDbCommand("insert into 日志内容 (id,内容) values(@id,@内容)", comm_Log)
+
+                    ch1789.Parameters.AddWithValue("@id", kdlxdf)
+                    ch1789.Parameters.AddWithValue("@内容", jsdoo)
+                    ch1789.ExecuteNonQuery()
+                    comm_Log.Close()
+
+                    ev("更新列表框数据", Nothing, 1)
+                    读取日志("")
+                    TextBox1添加_标题.Text = ""
+                    HtmlEditor1.BodyInnerText = ""
+                End If
+
+            End If
+
+            PictureBox1添加内容等待.Visible = False
+
+        Catch ex As Exception
+
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+        Try
+            ev("HtmlEditor工具条", Nothing, 10)
+
+        Catch ex As Exception
+
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        Try
+
+            ev("HtmlEditor工具条", Nothing, 10)
+
+        Catch ex As Exception
+
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+
+
+        End Try
+
+    End Sub
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        Try
+            ev("HtmlEditor工具条", Nothing, 10)
+
+        Catch ex As Exception
+
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+    ''' <summary>
+    ''' This handler also fires for the save-images box. Toggling that box while encryption is
+    ''' ticked without a password prompts again.
+    ''' </summary>
+    Private Sub CheckBox添加日志加密_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1添加保存图片.CheckedChanged, CheckBox添加日志加密.CheckedChanged
+        Try
+            If CheckBox添加日志加密.Checked = True Then
+
+                If 日志密码 = "" Then
+                    Dim ss As New 加密码
+                    ss.ShowDialog()
+                End If
+                ' If the dialog closes without setting a password, the box is unticked. This keeps
+                ' the checkbox state matching whether a key exists.
+                If 日志密码 = "" Then CheckBox添加日志加密.Checked = False
+
+            End If
+
+        Catch ex As Exception
+
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+    Private Sub dgvInfo_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
+        Try
+            Dim v As SolidBrush = New SolidBrush(dgvInfo.RowHeadersDefaultCellStyle.ForeColor)
+            ' Writes a 1-based row number into the row header, offset 20 px right and 4 px down.
+            e.Graphics.DrawString(((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture)), dgvInfo.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
+
+            If CBool(dgvInfo.Rows(e.RowIndex).Cells("加密").Value) Then
+
+                dgvInfo.Rows(e.RowIndex).Cells("加密图").Value = My.Resources.已锁定
+            Else
+                dgvInfo.Rows(e.RowIndex).Cells("加密图").Value = ""
+
+            End If
+            ' A value of 1 shows the reminder icon. Any other value clears it.
+            If dgvInfo.Rows(e.RowIndex).Cells("添加提醒").Value = 1 Then
+
+                dgvInfo.Rows(e.RowIndex).Cells("添加提醒图").Value = My.Resources.发邮件
+            Else
+                dgvInfo.Rows(e.RowIndex).Cells("添加提醒图").Value = ""
+
+            End If
+
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+
+
+        End Try
+    End Sub
+
+    Private Sub bdnInfo_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles bdnInfo.ItemClicked
+        Try
+
+            If e.ClickedItem.Text = "跳转" And ToolStripTextBox1.Text.Trim() <> "" Then
+                当前页 = ToolStripTextBox1.Text.Trim()
+                起始行 = 每页条数 * (CDbl(ToolStripTextBox1.Text.Trim()) - 1)
+                分页显示()
+            End If
+
+
+            If e.ClickedItem.Text = "上翻" Then
+
+                当前页 = 当前页 - 1
+
+                ' The page is decremented first and restored if it falls to 0, so 当前页 never goes
+                ' below 1.
+                If 当前页 <= 0 Then
+                    当前页 = 当前页 + 1
+                    MessageBox.Show("已经是第一页了")
+                    Exit Sub
+                End If
+                起始行 = 每页条数 * (当前页 - 1)
+                分页显示()
+            End If
+
+            If e.ClickedItem.Text = "下翻" Then
+                当前页 = 当前页 + 1
+
+                ' The same undo keeps 当前页 from passing 总页数.
+                If 当前页 > 总页数 Then
+                    当前页 = 当前页 - 1
+                    MessageBox.Show("已经是最后一页了")
+                    Exit Sub
+                End If
+
+                起始行 = 每页条数 * (当前页 - 1)
+                分页显示()
+            End If
+
+
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+
+
+    End Sub
+
+
+    Private Sub ListBox1分类_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1分类.MouseDoubleClick
+        Try
+
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+
+    End Sub
+End Class
