@@ -97,7 +97,7 @@ Partial Public Class Form1
                     Dim kdlx As Integer
                     ' A positive return is used as the new entry's id, both for the content row
                     ' and for the reminder grid.
-                    kdlx = x("insert into 图片日志 (标题,内容,分类,爬虫网址) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
+                    kdlx = x("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
                     If kdlx > 0 Then
                         ' Only a reminder whose year, month and hour equal the current ones goes
                         ' into the live reminder grid. The day is not compared.
@@ -139,7 +139,7 @@ Partial Public Class Form1
                 ' This branch runs when en is off and uses the 日志 tables. The steps are the same
                 ' as the 图片日志 branch.
                 Dim kdlxdf As Integer
-                kdlxdf = x("insert into 日志 (标题,内容,分类,爬虫网址) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
+                kdlxdf = x("insert into 日志 (提醒说明,标题,分类,保护,提醒) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
                 If kdlxdf > 0 Then
                     If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Year = Now.Year And DateTimePicker1添加日志提醒日期.Value.Month = Now.Month And DateTimePicker1添加日志提醒日期.Value.Hour = Now.Hour Then 提醒日志表.Rows.Add(kdlxdf, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
                     Dim jsdoo As String = HtmlEditor1.HTML
@@ -236,19 +236,19 @@ Partial Public Class Form1
             ' Writes a 1-based row number into the row header, offset 20 px right and 4 px down.
             e.Graphics.DrawString(((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture)), dgvInfo.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
 
-            If CBool(dgvInfo.Rows(e.RowIndex).Cells("加密").Value) Then
+            If CBool(dgvInfo.Rows(e.RowIndex).Cells("内容加密").Value) Then
 
-                dgvInfo.Rows(e.RowIndex).Cells("加密图").Value = My.Resources.已锁定
+                dgvInfo.Rows(e.RowIndex).Cells("内容加密1").Value = My.Resources.已锁定
             Else
-                dgvInfo.Rows(e.RowIndex).Cells("加密图").Value = ""
+                dgvInfo.Rows(e.RowIndex).Cells("内容加密1").Value = ""
 
             End If
             ' A value of 1 shows the reminder icon. Any other value clears it.
-            If dgvInfo.Rows(e.RowIndex).Cells("添加提醒").Value = 1 Then
+            If dgvInfo.Rows(e.RowIndex).Cells("内容提醒").Value = 1 Then
 
-                dgvInfo.Rows(e.RowIndex).Cells("添加提醒图").Value = My.Resources.发邮件
+                dgvInfo.Rows(e.RowIndex).Cells("内容提醒1").Value = My.Resources.发邮件
             Else
-                dgvInfo.Rows(e.RowIndex).Cells("添加提醒图").Value = ""
+                dgvInfo.Rows(e.RowIndex).Cells("内容提醒1").Value = ""
 
             End If
 
@@ -314,5 +314,71 @@ Partial Public Class Form1
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try
 
+    End Sub
+    Public 当前页 As Integer = 1, 起始行 As Integer = 0, 每页条数 As Integer = 10, 总页数 As Integer = 1
+
+    '读取日志（全部，或符合条件的），显示第一页
+    Public Sub 读取日志(ByVal 条件 As String)
+        Dim dt As New DataTable
+        dt.Columns.Add("日志id", GetType(Integer))
+        dt.Columns.Add("标题")
+        dt.Columns.Add("所属分类")
+        dt.Columns.Add("分类id")
+        dt.Columns.Add("保护", GetType(Boolean))
+        dt.Columns.Add("是否提醒", GetType(Integer))
+        dt.Columns.Add("日历时间", GetType(Date))
+        dt.Columns.Add("时间", GetType(Date))
+        dt.Columns.Add("内容")
+        Dim da As New OleDbDataAdapter("select 日志.日志id,标题,分类 as 所属分类,分类id,保护,cast(提醒 as integer) as 是否提醒,日历时间,时间,内容 from 日志 left join 内容表 on 日志.日志id=内容表.日志id order by 日志.日志id desc", New OleDbConnection(Notes_XmlHelper.ConnString))
+        da.Fill(dt)
+        日志总数 = dt.Rows.Count
+        If 条件 <> "" Then dt.DefaultView.RowFilter = 条件 : dt = dt.DefaultView.ToTable()
+        DataTable日志 = dt
+        总页数 = Max(1, CInt(Ceiling(dt.Rows.Count / 每页条数)))
+        当前页 = 1
+        起始行 = 0
+        分页显示()
+    End Sub
+
+    '在 dgvInfo 中显示当前页
+    Public Sub 分页显示()
+        Dim 页 As DataTable = DataTable日志.Clone()
+        页.Columns.Add("序号", GetType(Integer))
+        For i As Integer = 起始行 To Min(起始行 + 每页条数, DataTable日志.Rows.Count) - 1
+            页.ImportRow(DataTable日志.Rows(i))
+            页.Rows(页.Rows.Count - 1)("序号") = i + 1
+        Next
+        dgvInfo.AutoGenerateColumns = False
+        内容序号.DataPropertyName = "序号"
+        内容id.DataPropertyName = "日志id"
+        内容标题.DataPropertyName = "标题"
+        内容类别.DataPropertyName = "所属分类"
+        内容日期.DataPropertyName = "时间"
+        内容加密.DataPropertyName = "保护"
+        内容提醒.DataPropertyName = "是否提醒"
+        dgvInfo.DataSource = 页
+        txtCurrentPage.Text = 当前页
+        lblPageCount.Text = 总页数
+    End Sub
+
+    '主窗口的命令
+    Public Sub ev(ByVal 命令 As String, ByVal obj As Object, ByVal n As Integer)
+        If 命令 = "更新列表框数据" Then
+            ListBox1分类.Items.Clear()
+            ComboBox1添加分类.Items.Clear()
+            ComboBox搜索分类.Items.Clear()
+            ComboBox1添加分类.Items.Add("添加新分类")
+            ComboBox搜索分类.Items.Add("全部分类")
+            For Each r As DataRow In Notes_XmlHelper.DataTableSELECT(xmlPath分类).Rows
+                Dim 项 As New 分类和分类名(r("分类id").ToString, r("类名").ToString)
+                ListBox1分类.Items.Add(项)
+                ComboBox1添加分类.Items.Add(项)
+                ComboBox搜索分类.Items.Add(项)
+            Next
+            ComboBox1添加分类.SelectedIndex = 0
+            ComboBox搜索分类.SelectedIndex = 0
+        ElseIf 命令 = "HtmlEditor工具条" Then
+            HtmlEditor1.ShowToolBar = Not HtmlEditor1.ShowToolBar
+        End If
     End Sub
 End Class

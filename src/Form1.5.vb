@@ -23,22 +23,23 @@ Partial Public Class Form1
             If aTag.Contains("http://myurl/添加到网址收藏夹") Then
                 '打开管理窗体
                 Dim da As New 收藏夹
+                da.Button1确定添加.Text = "增加"
                 da.ShowDialog()
                 e.Cancel = True
             End If
             If aTag.Contains("http://myurl/删除网址") Then
                 If MsgBox("确定要删除此链接", MsgBoxStyle.YesNo, "剑儿工作通提示您") = MsgBoxResult.Yes Then
-                    cls_SQL.dr_sql("delete from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/删除网址/", "").Replace("'", "''"))
+                    cls_SQL.dr_sql("delete from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/删除网址/", "").Replace("'", "''") & "'")
                     cls_ip.fsdfgsdffe()
                     e.Cancel = True
                 End If
             End If
             If aTag.Contains("http://myurl/更新网址") Then
-                Dim drlx As DataTable = cls_SQL.cx_sql("select * from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/更新网址/", "").Replace("'", "''"))
+                Dim drlx As DataTable = cls_SQL.cx_sql("select * from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/更新网址/", "").Replace("'", "''") & "'")
                 Dim da As New 收藏夹
                 da.Button1确定添加.Tag = aTag.Replace("http://myurl/更新网址/", "")
                 da.Text = "更新剑儿：" & drlx.Rows(0).Item("renvonex").ToString
-                da.Button1确定添加.Text = "更新"
+                da.Button1确定添加.Text = "修改"
                 da.TextBox1名称.Text = drlx.Rows(0).Item("名称").ToString
                 da.TextBox1网址.Text = drlx.Rows(0).Item("网址").ToString
                 da.TextBox1排序.Text = drlx.Rows(0).Item("排序").ToString

@@ -17,10 +17,6 @@ Partial Public Class Form1
     Dim 字符串值1, 字符串值2 As String
     Dim 字符串值3 As String
 
-    Public 特价机票地址 As String
-    Public 淘宝购物地址 As String
-    Public 天气预报地址 As String
-
     Dim 日程提醒次数 As Integer '日程提醒次数
     Dim 日程每天提醒发生 As Boolean '日程每天提醒发生
     Dim 内容序列 As String '每次取得内容序列

@@ -5,9 +5,9 @@ Public Class 程序配置
         Dim dt As DataTable = B_operate.Select_YXbackinfo("select * from 系统备份信息")
         ' When both fields are empty the radio buttons and text boxes keep their designer defaults
         ' and the label stays blank.
-        If dt.Rows(0)("柾冋").ToString = "" And dt.Rows(0)("搨嫮").ToString = "" Then
+        If dt.Rows(0)("定时策略").ToString = "" And dt.Rows(0)("备份路径").ToString = "" Then
         Else
-            Dim 策略 As String = dt.Rows(0)("柾寚").ToString
+            Dim 策略 As String = dt.Rows(0)("定时策略").ToString
             ' Only "Day", "Week" and "Month" map to a schedule; any other value, including the
             ' "no" that saving writes, selects manual.
             If 策略 = "Day" Then
@@ -21,9 +21,9 @@ Public Class 程序配置
             Else
                 Me.RadioButton1no.Checked = True
             End If
-            Me.TextBox1备份路径.Text = dt.Rows(0)("儂弄笭瞰劓").ToString
-            Me.TextBox1手工备份路径.Text = dt.Rows(0)("柾屩鏗憗弄").ToString
-            Me.Label上次备份时间.Text = dt.Rows(0)("暮铜鏗憗扴礛").ToString
+            Me.TextBox1备份路径.Text = dt.Rows(0)("备份路径").ToString
+            Me.TextBox1手工备份路径.Text = dt.Rows(0)("手工备份路径").ToString
+            Me.Label上次备份时间.Text = dt.Rows(0)("上次备份时间").ToString
         End If
     End Sub
 

@@ -78,8 +78,8 @@ Public Class 内容详细窗口
                 If DateTimePicker1.Value.Year = Now.Year And DateTimePicker1.Value.Month = Now.Month And DateTimePicker1.Value.Hour = Now.Hour Then
                     DataTable日志提醒.Rows.Add(New Object() {Button1修改.Tag, TextBox1标题.Text.Trim, DateTimePicker1.Value})
                     Form1主窗口.DataGridView1日志提醒.DataSource = DataTable日志提醒
-                    Form1主窗口.提醒日志标题id.DataPropertyName = "日志id"
-                    Form1主窗口.提醒日志时间.DataPropertyName = "日历时间"
+                    Form1主窗口.提醒日志标题id.DataPropertyName = "id"
+                    Form1主窗口.提醒日志时间.DataPropertyName = "时间"
                     Form1主窗口.提醒日志标题.DataPropertyName = "标题"
                 End If
 
@@ -88,7 +88,7 @@ Public Class 内容详细窗口
                 是否加密 = True
             End If
             Dim now日志修改时间 = Now
-            Notes_XmlHelper.UpdateRow("update日志 set 标题='" & TextBox1标题.Text.Trim.Replace("'", "''") & "',时间='" & CStr(now日志修改时间) & "',分类id='" & ComboBox1修改分类.SelectedValue & "',保护=" & 是否加密 & ",提醒=" & 是否提醒 & 提醒text & " where 日志id=" & Button1修改.Tag)
+            Notes_XmlHelper.UpdateRow("update 日志 set 标题='" & TextBox1标题.Text.Trim.Replace("'", "''") & "',时间='" & CStr(now日志修改时间) & "',分类id='" & ComboBox1修改分类.SelectedValue & "',保护=" & 是否加密 & ",提醒=" & 是否提醒 & 提醒text & " where 日志id=" & Button1修改.Tag)
             Dim 内容string = HtmlEditor1.HTML.ToLower
             If CheckBox1保存图片.Checked Then
                 GetpicListFromText(HtmlEditor1.HTML)
@@ -119,20 +119,20 @@ Public Class 内容详细窗口
                     Exit For
                 End If
             Next
-            If Me.TextBox1标题.Tag > 0 Then
-                Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("标题").Value = Me.TextBox1标题.Text.Trim
-                Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("所属分类").Value = Me.ComboBox1修改分类.Text
-                Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("时间").Value = now日志修改时间
+            If Me.TextBox1标题.Tag >= 0 Then
+                Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容标题").Value = Me.TextBox1标题.Text.Trim
+                Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容类别").Value = Me.ComboBox1修改分类.Text
+                Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容日期").Value = now日志修改时间
 
                 If 是否加密 Then
-                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("日志保护").Value = True
+                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容加密").Value = True
                 Else
-                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("日志保护").Value = False
+                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容加密").Value = False
                 End If
                 If 是否提醒 = 1 Then
-                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("日历时间").Value = 1
+                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容提醒").Value = 1
                 Else
-                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("日历时间").Value = 0
+                    Form1主窗口.dgvInfo.Rows(Me.TextBox1标题.Tag).Cells("内容提醒").Value = 0
                 End If
             End If
             For i = 0 To Form1主窗口.DataGridView1日志提醒.Rows.Count - 1

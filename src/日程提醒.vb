@@ -24,7 +24,7 @@ Public Class 日程提醒
             ' A Tag that is not numeric throws here, and the catch leaves the click silently doing
             ' nothing.
             _日程.日程id = CInt(Label1提醒内容.Tag)
-            _日程.状态 = "已显示"
+            _日程.状态 = "提醒"
             ' Hidden rather than closed, so the pop-up stays hidden and undisposed after the
             ' dialog returns.
             Me.Hide()
