@@ -1,0 +1,38 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+'每个测试从空的数据库与设置开始
+<CollectionDefinition("界面")>
+Public Class 界面集合
+    Implements ICollectionFixture(Of 界面夹具)
+End Class
+
+'测试完后释放窗口，免得进程退出时终结器出错
+Public Class 界面夹具
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Dispose()
+        Next
+        Form1主窗口.Dispose()
+        Application.Exit()
+    End Sub
+End Class
+
+<Collection("界面")>
+Public MustInherit Class 测试环境
+    Protected ReadOnly 主窗口 As Form1 = Form1主窗口
+
+    Protected Sub New()
+        For Each 文件 As String In {"log.mdb", "sdlt.mdb", "dralerix.ini"}
+            File.Delete(Path.Combine(Application.StartupPath, 文件))
+        Next
+        Dim 原样 As String = Path.Combine(Application.StartupPath, "分类原样.xml")
+        If Not File.Exists(原样) Then File.Copy(xmlPath分类, 原样)
+        File.Copy(原样, xmlPath分类, True)
+    End Sub
+
+    Protected Function 日志行数() As Integer
+        Return 数据库连接串.查询(Notes_XmlHelper.ConnString, "select * from 日志").Rows.Count
+    End Function
+End Class
