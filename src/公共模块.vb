@@ -96,6 +96,11 @@ Public Module 公共模块
         写入错误日志(文本)
     End Sub
 
+    '提醒的声音，设置中“软件声音”关闭时不响
+    Public Sub 提醒声音()
+        If 读取设置("设置", "软件声音", PubPublic) <> "0" Then Beep()
+    End Sub
+
     Public Sub 错误信息提示(ByVal 文本 As String)
         MsgBox(文本, MsgBoxStyle.Critical, "错误")
     End Sub

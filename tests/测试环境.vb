@@ -32,6 +32,19 @@ Public MustInherit Class 测试环境
         File.Copy(原样, xmlPath分类, True)
     End Sub
 
+    '下一个模态窗口（对话框或 MsgBox）出现时交给 处理，例如设 DialogResult 关闭它
+    Protected Shared Sub 应答模态窗口(ByVal 处理 As Action(Of Form))
+        Dim 原有 As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList()
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim 新 As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) Not 原有.Contains(f) AndAlso f.Modal)
+                               If 新 Is Nothing Then Exit Sub
+                               t.Stop()
+                               处理(新)
+                           End Sub
+        t.Start()
+    End Sub
+
     Protected Function 日志行数() As Integer
         Return 数据库连接串.查询(Notes_XmlHelper.ConnString, "select * from 日志").Rows.Count
     End Function
