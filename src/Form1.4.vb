@@ -207,7 +207,7 @@ Partial Public Class Form1
     End Sub
 
     '网址收藏夹
-    Private Sub 加载网址收藏夹(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 加载网址收藏夹(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Try
             ' The Navigate call uses a relative name. The DocumentText assignment below then
             ' replaces that page with the file read from the startup folder.
