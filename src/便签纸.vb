@@ -152,34 +152,34 @@ Public Class 便签纸
                 conn1.Close()
                 Call 刷新便签纸()
                 ' RemoveAt is safe inside this For only because Exit For follows at once; the
-                ' upper bound was fixed at entry. If no open window has this id, no window is
-                ' created even when 嵌入桌面 is checked.
+                ' upper bound was fixed at entry. With 嵌入桌面 checked a new window is shown
+                ' whether or not one was open.
                 For i As Integer = 0 To 便签总数组.Count - 1
                     Dim itm As Object = 便签总数组(i)
                     ' Windows whose id is still 0 never match a saved note.
                     If CType(itm, 嵌入桌面便签纸).便签id > 0 Then
                         If CType(itm, 嵌入桌面便签纸).便签id = Me.便签id Then
-                            CType(itm, 嵌入桌面便签纸).Close()
+                            CType(itm, 嵌入桌面便签纸).Dispose() 'Mono 不关闭模态对话框期间被禁用的窗口，Close 无效
                             便签总数组.RemoveAt(i)
-                            If Me.CheckBox1嵌入桌面.Checked = True Then
-                                Dim FormX1 As New 嵌入桌面便签纸
-                                FormX1.便签id = Me.便签id
-                                FormX1.背景 = 十六进制颜色.HexToRGB(tempBackColor)
-                                FormX1.字体 = 十六进制颜色.HexToRGB(tempforecolor)
-                                FormX1.背景1 = tempBackColor
-                                FormX1.字体1 = tempforecolor
-                                FormX1.Label1时间.Text = Now
-                                FormX1.内容 = tempContent
-                                FormX1.针头 = Me.ComboBox1便签针头.SelectedIndex
-                                FormX1.位置X = 坐标X
-                                FormX1.位置Y = 坐标Y
-                                便签总数组.Add(FormX1)
-                                FormX1.Show()
-                            End If
                             Exit For
                         End If
                     End If
                 Next
+                If Me.CheckBox1嵌入桌面.Checked = True Then
+                    Dim FormX1 As New 嵌入桌面便签纸
+                    FormX1.便签id = Me.便签id
+                    FormX1.背景 = 十六进制颜色.HexToRGB(tempBackColor)
+                    FormX1.字体 = 十六进制颜色.HexToRGB(tempforecolor)
+                    FormX1.背景1 = tempBackColor
+                    FormX1.字体1 = tempforecolor
+                    FormX1.Label1时间.Text = Now
+                    FormX1.内容 = tempContent
+                    FormX1.针头 = Me.ComboBox1便签针头.SelectedIndex
+                    FormX1.位置X = 坐标X
+                    FormX1.位置Y = 坐标Y
+                    便签总数组.Add(FormX1)
+                    FormX1.Show()
+                End If
                 ' Only edit mode closes the form. Add mode stays open for further notes.
                 Me.Close()
             End If

@@ -255,14 +255,23 @@ Public Module 公共模块
 #Region "日程与便签"
     '重新读取日程表格
     Public Sub 刷新日程表格()
-        Form1主窗口.DataGridView1日程.DataSource = 数据库连接串.DataTable("select id as 日程id,标题 as 日程内容,开始时间 as 日程时间,提醒 as 日程提醒,iif(完成=1,'已完成','未完成') as 日程是否完成1 from 日程 order by 开始时间")
+        绑定表格(Form1主窗口.DataGridView1日程, 数据库连接串.DataTable("select id as 日程id,标题 as 日程内容,开始时间 as 日程时间,提醒 as 日程提醒,iif(完成=1,'已完成','完成') as 日程是否完成,iif(完成=1,'已完成','未完成') as 日程是否完成1 from 日程 order by 开始时间"))
+    End Sub
+
+    '设计器的列没有 DataPropertyName：按列名绑定，不另生成列
+    Private Sub 绑定表格(ByVal 表格 As DataGridView, ByVal dt As DataTable)
+        表格.AutoGenerateColumns = False
+        For Each 列 As DataGridViewColumn In 表格.Columns
+            If dt.Columns.Contains(列.Name) Then 列.DataPropertyName = 列.Name
+        Next
+        表格.DataSource = dt
     End Sub
 
     '每天、每周、每月的提醒表格
     Public Sub 日程表格()
-        Form1主窗口.DataGridView1日程每天提醒.DataSource = 提醒日程("每日", "每天")
-        Form1主窗口.DataGridView1每周提醒日程.DataSource = 提醒日程("每周", "每周")
-        Form1主窗口.DataGridView1每月提醒日程.DataSource = 提醒日程("每月", "每月")
+        绑定表格(Form1主窗口.DataGridView1日程每天提醒, 提醒日程("每日", "每天"))
+        绑定表格(Form1主窗口.DataGridView1每周提醒日程, 提醒日程("每周", "每周"))
+        绑定表格(Form1主窗口.DataGridView1每月提醒日程, 提醒日程("每月", "每月"))
     End Sub
 
     Private Function 提醒日程(ByVal 提醒 As String, ByVal 列名 As String) As DataTable
@@ -293,7 +302,7 @@ Public Module 公共模块
     End Sub
 
     Public Sub 刷新便签纸()
-        Form1主窗口.DataGridView1便签纸.DataSource = 数据库连接串.DataTable("select id as 便签id,id as 便签纸ID,内容 as 便签纸内容,iif(嵌入=1,'桌面','列表') as 便签纸状态,嵌入 as 便签纸状态1,背景颜色 as 便签纸背景,位置 as 便签纸坐标,字体颜色 as 字体颜色值,便签样式 as 便签针头 from 便签纸 order by id")
+        绑定表格(Form1主窗口.DataGridView1便签纸, 数据库连接串.DataTable("select id as 便签id,内容 as 便签纸内容,iif(嵌入=1,'桌面','列表') as 便签纸状态,iif(嵌入=1,'缩进桌面','') as 便签纸嵌入桌面,嵌入 as 便签纸状态1,背景颜色 as 便签纸背景,位置 as 便签纸坐标,字体颜色 as 字体颜色值,便签样式 as 便签针头 from 便签纸 order by id"))
     End Sub
 #End Region
 End Module

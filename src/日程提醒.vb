@@ -14,6 +14,8 @@ Public Class 日程提醒
             Label1.Text = ""
             Timer2.Enabled = True
             Timer2.Interval = 3000
+            Timer1.Enabled = True
+            Timer1.Interval = 1000
         Catch ex As Exception
         End Try
     End Sub
