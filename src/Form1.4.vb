@@ -10,6 +10,41 @@ Imports System.Collections.Generic
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    '网络新闻
+    Private Sub 网络新闻ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网络新闻ToolStripMenuItem.Click
+        Try
+            If Not CheckString("网络新闻", "添加网络新闻", "", PubPublic) Then
+                FormStyle.Show("选择后将在软件中添加一个标签。" & vbCrLf & _
+                               "添加网络新闻标签", "信息", "添加", PubPublic)
+
+                网络新闻ToolStripMenuItem.Text = "删除网络新闻" '更改状态
+                TabControl1.TabPages.Add(TabPage1网络新闻) '将“网络新闻”标签添加到视图中
+                If 网络新闻地址 <> "" And CheckString("网络新闻", "网络新闻地址", "", PubPublic) Then WebBrowser网络新闻.Navigate(网络新闻地址)
+                TabControl1.SelectedTab = TabPage1网络新闻 '将视图定位在“网络新闻”标签上
+            Else
+                FormStyle.Show("选择后将删除已添加的网络新闻标签，以再次添加。" & vbCrLf & _
+                               "删除网络新闻标签", "信息", "删除", PubPublic)
+                网络新闻ToolStripMenuItem.Text = "添加网络新闻" '更改状态
+                TabControl1.TabPages.Remove(TabPage1网络新闻) '将“网络新闻”标签从视图中移除
+            End If
+        Catch ex As Exception
+            FormStyle.Show("错误类型：" & ex.Message & vbCrLf & _
+                           "点击详细查看详细错误信息。" & vbCrLf & _
+                           "提示：该窗体可能已经打开，错误也可能由此引起。", "警告", "网络新闻", PubPublic)
+            ExceptionLog(ex.Message & vbCrLf & "StackTrace：" & ex.StackTrace & vbCrLf) '输出错误日志
+        End Try
+    End Sub
+
+    '数据备份（托盘）
+    Private Sub 数据备份ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 数据备份ToolStripMenuItem.Click
+        Try
+            Dim da As New 程序配置
+            da.ShowDialog()
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
     '特价机票
     ''' <summary>
     ''' Toggles the flight-deals tab. The branch depends on what CheckString returns, not on whether
@@ -186,9 +221,10 @@ Partial Public Class Form1
 
     Private Sub 计算器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 计算器ToolStripMenuItem.Click
         Try
-            ' calc.exe is found through the system search path. Failures are ignored.
+            ' calc.exe is found through the system search path. A failure says the file is missing.
             Process.Start("calc.exe") '打开计算器
         Catch ex As Exception
+            cls_ip.onerror3("calc.exe", "")
         End Try
     End Sub
 
@@ -251,7 +287,7 @@ Partial Public Class Form1
     ''' Same toggle pattern. The page content comes from the favourites loader, not from this
     ''' handler.
     ''' </summary>
-    Private Sub 网址收藏夹ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网址收藏夹ToolStripMenuItem.Click
+    Private Sub 网址收藏夹ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 网址收藏夹ToolStripMenuItem.Click, 网址收藏夹ToolStripMenuItem1.Click
         Try
             If Not CheckString("网址收藏夹", "添加网址收藏夹", "", PubPublic) Then
                 FormStyle.Show("选择后将在软件中添加一个标签。" & vbCrLf & _

@@ -229,6 +229,7 @@ Partial Public Class Form1
         Try
             System.Diagnostics.Process.Start("Calc")
         Catch ex As Exception
+            cls_ip.onerror3("Calc", "")
         End Try
     End Sub
 

@@ -59,7 +59,7 @@ Partial Public Class Form1
         Try
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\包含文件.txt") = True Then
                 Dim TXTINFO As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\包含文件.txt")
-                Dim MAXTXT() As String = TXTINFO.Split(vbCrLf)
+                Dim MAXTXT() As String = TXTINFO.Split(vbLf)
                 我的软件ToolStripMenuItem.DropDownItems.Clear()
                 Dim i As Integer
                 For i = 0 To MAXTXT.Length - 1
@@ -192,7 +192,7 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Only records the item; no drag operation is started, and the move happens in MouseUp using
-    ''' the last hovered item.
+    ''' the item under the pointer there.
     ''' </summary>
     Private Sub ListView1我的软件_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles ListView1我的软件.ItemDrag
         Try
@@ -204,6 +204,7 @@ Partial Public Class Form1
     End Sub
     Private Sub ListView1我的软件_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1我的软件.MouseUp
         Try
+            If draggingmode Then aboveitem = ListView1我的软件.GetItemAt(e.X, e.Y) Else aboveitem = Nothing
             draggingmode = False
             If aboveitem IsNot Nothing AndAlso draggingitem IsNot Nothing Then
                 If draggingitem.Index <> aboveitem.Index Then
@@ -226,7 +227,6 @@ Partial Public Class Form1
 
     Private Sub ListView1我的软件_ItemMouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemMouseHoverEventArgs) Handles ListView1我的软件.ItemMouseHover
         Try
-            ' The last hovered item is the drop target.
             Me.aboveitem = e.Item
             ' Clearing first keeps at most one item selected; during a drag the hovered item is
             ' highlighted as the target.
@@ -244,7 +244,7 @@ Partial Public Class Form1
 
     Private Sub ListView1我的软件_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1我的软件.MouseClick
         Try
-            If e.Button = MouseButtons.Left Then
+            If e.Button = MouseButtons.Left And Not draggingmode Then
                 For Each lsy As ListViewItem In ListView1我的软件.Items
                     If lsy.Selected = True And lsy.Tag <> "" Then
                         If My.Computer.FileSystem.FileExists(lsy.Tag) = True Then
@@ -253,9 +253,8 @@ Partial Public Class Form1
                             Exit For
                         Else
                             MsgBox("源文件已被移走或删除，请重新选择该文件！")
-                            ' Removed from the view only; 包含文件.txt still lists it until 进行排序 runs
-                            ' again.
                             ListView1我的软件.Items.RemoveAt(lsy.Index)
+                            进行排序()
                             Exit For
                         End If
                     End If
@@ -269,7 +268,8 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub 打开选中ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开选中ToolStripMenuItem.Click
+    '菜单“打开程序”
+    Private Sub 打开选中ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开ToolStripMenuItem.Click
         Try
             For Each lsy As ListViewItem In ListView1我的软件.Items
                 If lsy.Selected = True And lsy.Tag <> "" Then
@@ -352,7 +352,8 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub 打开ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开ToolStripMenuItem.Click
+    '菜单“打开文件位置”
+    Private Sub 打开ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开选中ToolStripMenuItem.Click
         Try
             For Each lsy As ListViewItem In ListView1我的软件.Items
 
