@@ -51,6 +51,11 @@ Partial Public Class Form1
             ToolStripStatusLabel2注册程序.Visible = Not 已注册
             程序注册ToolStripMenuItem.Visible = Not 已注册
             读取全部列表()
+            '可选的标签页只在设置中的开关打开时留在视图中
+            For Each 页 As TabPage In {TabPage1网络新闻, TabPage1特价机票, TabPage1淘宝购物, TabPage1网址收藏夹, TabPage1我的软件}
+                Dim 名 As String = 页.Name.Replace("TabPage1", "")
+                If 读取设置(名, "添加" & 名, PubPublic) <> "1" Then TabControl1.TabPages.Remove(页)
+            Next
             If File.Exists(Application.StartupPath & "\备忘录.txt") Then RichTextBox1备忘录.Text = File.ReadAllText(Application.StartupPath & "\备忘录.txt", System.Text.Encoding.UTF8)
             日程定时提醒()
             Timer检测日志提醒.Enabled = True
