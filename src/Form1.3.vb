@@ -230,25 +230,29 @@ Partial Public Class Form1
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try
     End Sub
+    Private 锁图 As Image = My.Resources.已锁定, 提醒图 As Image = My.Resources.发邮件, 空图 As Image = New Bitmap(1, 1)
     Private Sub dgvInfo_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         Try
             Dim v As SolidBrush = New SolidBrush(dgvInfo.RowHeadersDefaultCellStyle.ForeColor)
             ' Writes a 1-based row number into the row header, offset 20 px right and 4 px down.
             e.Graphics.DrawString(((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture)), dgvInfo.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
 
+            ' The marks are fixed images (each My.Resources call gives a new Bitmap, and setting a
+            ' cell to a new value repaints the row, which painted again for ever). An image cell
+            ' needs an image: 空图 is the empty mark.
             If CBool(dgvInfo.Rows(e.RowIndex).Cells("内容加密").Value) Then
 
-                dgvInfo.Rows(e.RowIndex).Cells("内容加密1").Value = My.Resources.已锁定
+                dgvInfo.Rows(e.RowIndex).Cells("内容加密1").Value = 锁图
             Else
-                dgvInfo.Rows(e.RowIndex).Cells("内容加密1").Value = ""
+                dgvInfo.Rows(e.RowIndex).Cells("内容加密1").Value = 空图
 
             End If
             ' A value of 1 shows the reminder icon. Any other value clears it.
             If dgvInfo.Rows(e.RowIndex).Cells("内容提醒").Value = 1 Then
 
-                dgvInfo.Rows(e.RowIndex).Cells("内容提醒1").Value = My.Resources.发邮件
+                dgvInfo.Rows(e.RowIndex).Cells("内容提醒1").Value = 提醒图
             Else
-                dgvInfo.Rows(e.RowIndex).Cells("内容提醒1").Value = ""
+                dgvInfo.Rows(e.RowIndex).Cells("内容提醒1").Value = 空图
 
             End If
 
@@ -262,6 +266,7 @@ Partial Public Class Form1
     Private Sub bdnInfo_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles bdnInfo.ItemClicked
         Try
 
+            If e.ClickedItem.Text = "跳转" And (Val(ToolStripTextBox1.Text) < 1 Or Val(ToolStripTextBox1.Text) > 总页数) Then MessageBox.Show("请输入 1 到 " & 总页数 & " 之间的页码") : Exit Sub
             If e.ClickedItem.Text = "跳转" And ToolStripTextBox1.Text.Trim() <> "" Then
                 当前页 = ToolStripTextBox1.Text.Trim()
                 起始行 = 每页条数 * (CDbl(ToolStripTextBox1.Text.Trim()) - 1)
@@ -315,6 +320,178 @@ Partial Public Class Form1
         End Try
 
     End Sub
+    Private Sub CheckBox1添加日志提醒_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1添加日志提醒.CheckedChanged
+        Try
+            DateTimePicker1添加日志提醒日期.Visible = CheckBox1添加日志提醒.Checked
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    '按关键字（标题，勾选内容时也查内容）、分类、加密、提醒与日期搜索日志
+    Private Sub Button确定搜索_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button确定搜索.Click
+        Try
+            Dim 关键字 As String = TextBox关键字.Text.Trim().Replace("'", "''")
+            Dim 条件 As String = "标题 LIKE '%" & 关键字 & "%'"
+            If CheckBox1搜索内容.Checked Then 条件 = "(" & 条件 & " OR 内容 LIKE '%" & 关键字 & "%')"
+            If ComboBox搜索分类.SelectedIndex > 0 Then 条件 &= " AND 所属分类 = '" & ComboBox搜索分类.Text.Replace("'", "''") & "'"
+            If CheckBox加密.Checked Then 条件 &= " AND 保护 = True"
+            If CheckBox1搜索提醒.Checked Then 条件 &= " AND 是否提醒 = 1"
+            If DateTimePicker1搜索.Checked Then 条件 &= String.Format(System.Globalization.CultureInfo.InvariantCulture, " AND 时间 >= #{0:MM/dd/yyyy}# AND 时间 < #{1:MM/dd/yyyy}#", DateTimePicker1搜索.Value.Date, DateTimePicker1搜索.Value.Date.AddDays(1))
+            读取日志(条件)
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    Private Sub TextBox关键字_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox关键字.KeyPress
+        If e.KeyChar = ChrW(Keys.Enter) Then e.Handled = True : Button确定搜索_Click(sender, e)
+    End Sub
+
+    Private Sub ListBox1分类_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox1分类.MouseClick, ListBox1分类.SelectedIndexChanged
+        Try
+            If ListBox1分类.SelectedItem IsNot Nothing Then 读取日志("所属分类 = '" & ListBox1分类.Text.Replace("'", "''") & "'")
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    '分类文件：添加（新 id = 最大 id + 1）、改名、删除，然后刷新分类列表
+    Private Sub 添加分类ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 添加分类ToolStripMenuItem.Click, Button1添加新分类.Click
+        Try
+            Dim 名 As String = InputBox("请输入新分类的名称：", "添加分类").Trim()
+            If 名 = "" Then SB("分类名不能为空", ListBox1分类) : Exit Sub
+            Dim 表 As DataTable = Notes_XmlHelper.DataTableSELECT(xmlPath分类)
+            Dim 最大 As Integer = 0
+            For Each r As DataRow In 表.Rows
+                最大 = Max(最大, CInt(r("分类id")))
+            Next
+            表.Rows.Add(最大 + 1, 名)
+            表.DataSet.WriteXml(xmlPath分类)
+            ev("更新列表框数据", Nothing, 1)
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    Private Sub 修改分类ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 修改分类ToolStripMenuItem.Click
+        Try
+            If ListBox1分类.SelectedItem Is Nothing Then SB("请先选中一个分类", ListBox1分类) : Exit Sub
+            Dim 项 As 分类和分类名 = ListBox1分类.SelectedItem
+            Dim 名 As String = InputBox("请输入分类的新名称：", "修改分类", 项.类名).Trim()
+            If 名 = "" Then SB("分类名不能为空", ListBox1分类) : Exit Sub
+            Dim 表 As DataTable = Notes_XmlHelper.DataTableSELECT(xmlPath分类)
+            表.Select("分类id = '" & 项.分类id & "'")(0)("类名") = 名
+            表.DataSet.WriteXml(xmlPath分类)
+            '日志按分类名归类，改名后的分类仍带着原来的日志
+            Dim conn As New OleDbConnection(Notes_XmlHelper.ConnString)
+            conn.Open()
+            Dim cmd As New OleDbCommand("update 日志 set 分类=@新 where 分类=@旧", conn)
+            cmd.Parameters.AddWithValue("@新", 名)
+            cmd.Parameters.AddWithValue("@旧", 项.类名)
+            cmd.ExecuteNonQuery()
+            conn.Close()
+            ev("更新列表框数据", Nothing, 1)
+            读取日志("")
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    Private Sub 删除选中ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除选中ToolStripMenuItem.Click
+        Try
+            If ListBox1分类.SelectedItem Is Nothing Then SB("请先选中一个分类", ListBox1分类) : Exit Sub
+            Dim 项 As 分类和分类名 = ListBox1分类.SelectedItem
+            If MsgBox("确定删除分类「" & 项.类名 & "」吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "删除分类") <> MsgBoxResult.Yes Then Exit Sub
+            Dim 表 As DataTable = Notes_XmlHelper.DataTableSELECT(xmlPath分类)
+            表.Rows.Remove(表.Select("分类id = '" & 项.分类id & "'")(0))
+            表.DataSet.WriteXml(xmlPath分类)
+            ev("更新列表框数据", Nothing, 1)
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    '标题链接打开 详细内容查看，修改按钮打开 内容详细窗口，删除按钮问过后删除日志
+    Private Sub dgvInfo_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInfo.CellContentClick
+        Try
+            If e.RowIndex < 0 Then Exit Sub
+            Dim 行 As DataRow = DataTable日志.Select("日志id = " & dgvInfo.Rows(e.RowIndex).Cells("内容id").Value)(0)
+            Dim 列 As String = dgvInfo.Columns(e.ColumnIndex).Name
+            If 列 = "内容删除" Then
+                If MsgBox("确定删除日志「" & 行("标题") & "」吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "删除日志") <> MsgBoxResult.Yes Then Exit Sub
+                Dim conn As New OleDbConnection(Notes_XmlHelper.ConnString)
+                conn.Open()
+                For Each 表 As String In {"日志", "内容表"}
+                    Dim cmd As New OleDbCommand("delete from " & 表 & " where 日志id=@id", conn)
+                    cmd.Parameters.AddWithValue("@id", 行("日志id"))
+                    cmd.ExecuteNonQuery()
+                Next
+                conn.Close()
+                For Each r As DataRow In 提醒日志表.Select("id = '" & 行("日志id") & "'")
+                    提醒日志表.Rows.Remove(r)
+                Next
+                读取日志("")
+            ElseIf 列 = "内容标题" Or 列 = "内容修改" Then
+                Dim f As New 详细内容查看
+                f.Text = 行("标题")
+                f.Label2dvid.Text = e.RowIndex
+                f.Label分类.Text = 行("所属分类").ToString
+                f.Label分类.Tag = 行("分类id").ToString
+                If f.Label分类.Tag = "" Then
+                    For Each r As DataRow In Notes_XmlHelper.DataTableSELECT(xmlPath分类).Select("类名 = '" & f.Label分类.Text.Replace("'", "''") & "'")
+                        f.Label分类.Tag = r("分类id")
+                    Next
+                End If
+                f.Label加密.Text = IIf(行("保护"), "加密", "未加密")
+                f.Label加密.Tag = IIf(行("保护"), "0", "1")
+                f.Label2添加时间.Text = 行("时间").ToString
+                f.Label提醒.Text = IIf(行("是否提醒") = 1, "提醒：", "不提醒")
+                f.Label提醒.Tag = IIf(行("是否提醒") = 1, 1, 0)
+                f.Label提醒时间.Text = IIf(行("是否提醒") = 1, 行("日历时间").ToString, "")
+                f.Button1修改本内容.Tag = 行("日志id")
+                f.内容 = 行("内容").ToString
+                If 列 = "内容标题" Then f.Show() Else f.Button1修改本内容_Click(sender, e)
+            End If
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    '把网络新闻页面的文档放进编辑器
+    Private Sub Button1添加_网络文章_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1添加_网络文章.Click
+        Try
+            存储页面地址1 = Convert.ToString(WebBrowser网络新闻.Url)
+            Timer4浏览器转本地.Enabled = True
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    Private Sub Timer4浏览器转本地_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4浏览器转本地.Tick
+        Try
+            Timer4浏览器转本地.Enabled = False
+            If WebBrowser网络新闻.DocumentText = "" Then SB("网络新闻页面还没有内容", HtmlEditor1) : Exit Sub
+            HtmlEditor1.HTML = WebBrowser网络新闻.DocumentText
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
+
+    '到时的日志提醒：右下角通知并响一声，然后从提醒表中取下
+    Private Sub Timer检测日志提醒_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer检测日志提醒.Tick
+        Try
+            For i As Integer = 提醒日志表.Rows.Count - 1 To 0 Step -1
+                If 提醒日志表.Rows(i)("时间") <= Now Then
+                    ShowOnWindowsBottomRight(提醒日志表.Rows(i)("标题"), "日志提醒", 10)
+                    提醒声音()
+                    提醒日志表.Rows.RemoveAt(i)
+                End If
+            Next
+        Catch ex As Exception
+            写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
+        End Try
+    End Sub
     Public 当前页 As Integer = 1, 起始行 As Integer = 0, 每页条数 As Integer = 10, 总页数 As Integer = 1
 
     '读取日志（全部，或符合条件的），显示第一页
@@ -343,13 +520,10 @@ Partial Public Class Form1
     '在 dgvInfo 中显示当前页
     Public Sub 分页显示()
         Dim 页 As DataTable = DataTable日志.Clone()
-        页.Columns.Add("序号", GetType(Integer))
         For i As Integer = 起始行 To Min(起始行 + 每页条数, DataTable日志.Rows.Count) - 1
             页.ImportRow(DataTable日志.Rows(i))
-            页.Rows(页.Rows.Count - 1)("序号") = i + 1
         Next
         dgvInfo.AutoGenerateColumns = False
-        内容序号.DataPropertyName = "序号"
         内容id.DataPropertyName = "日志id"
         内容标题.DataPropertyName = "标题"
         内容类别.DataPropertyName = "所属分类"

@@ -35,9 +35,9 @@ Partial Class Form1
     Friend WithEvents 内容类别 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents 内容日期 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents 内容加密 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents 内容加密1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 内容加密1 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents 内容提醒 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents 内容提醒1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 内容提醒1 As System.Windows.Forms.DataGridViewImageColumn
     Friend WithEvents 内容修改 As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents 内容删除 As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents 重新加定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -69,9 +69,9 @@ Partial Class Form1
         Me.内容类别 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.内容日期 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.内容加密 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.内容加密1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.内容加密1 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.内容提醒 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.内容提醒1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.内容提醒1 = New System.Windows.Forms.DataGridViewImageColumn()
         Me.内容修改 = New System.Windows.Forms.DataGridViewButtonColumn()
         Me.内容删除 = New System.Windows.Forms.DataGridViewButtonColumn()
         Me.GroupBox1内容列表_设置 = New System.Windows.Forms.GroupBox()
@@ -520,8 +520,6 @@ Partial Class Form1
         Me.bdnInfo.Location = New System.Drawing.Point(3, 300)
         Me.bdnInfo.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.bdnInfo.MoveLastItem = Me.BindingNavigatorMoveLastItem
-        Me.bdnInfo.MoveNextItem = Me.BindingNavigatorMoveNextItem
-        Me.bdnInfo.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
         Me.bdnInfo.Name = "bdnInfo"
         Me.bdnInfo.PositionItem = Me.BindingNavigatorPositionItem
         Me.bdnInfo.Size = New System.Drawing.Size(803, 25)
@@ -566,12 +564,12 @@ Partial Class Form1
         '
         'BindingNavigatorMovePreviousItem
         '
-        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
         Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
         Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
         Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(23, 22)
-        Me.BindingNavigatorMovePreviousItem.Text = "移到上一条"
+        Me.BindingNavigatorMovePreviousItem.Text = "上翻"
         '
         'BindingNavigatorSeparator
         '
@@ -594,12 +592,12 @@ Partial Class Form1
         '
         'BindingNavigatorMoveNextItem
         '
-        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
         Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
         Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
         Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(23, 22)
-        Me.BindingNavigatorMoveNextItem.Text = "移到下一条"
+        Me.BindingNavigatorMoveNextItem.Text = "下翻"
         '
         'BindingNavigatorMoveLastItem
         '
@@ -655,12 +653,13 @@ Partial Class Form1
         '
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(30, 25)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(30, 0)
         '
         'ToolStripLabel1
         '
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         Me.ToolStripLabel1.Size = New System.Drawing.Size(32, 22)
-        Me.ToolStripLabel1.Text = "页码"
+        Me.ToolStripLabel1.Text = "跳转"
         '
         'GroupBox1内容列表_内容列表
         '
@@ -759,7 +758,7 @@ Partial Class Form1
         Me.dgvInfo.AllowUserToResizeRows = False
         Me.dgvInfo.ColumnHeadersHeight = 25
         Me.dgvInfo.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.dgvInfo.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.内容序号, Me.内容id, Me.内容标题, Me.内容类别, Me.内容日期, Me.内容加密, Me.内容加密1, Me.内容提醒, Me.内容提醒1, Me.内容修改, Me.内容删除})
+        Me.dgvInfo.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.内容序号, Me.内容标题, Me.内容类别, Me.内容日期, Me.内容加密1, Me.内容提醒1, Me.内容修改, Me.内容删除, Me.内容id, Me.内容加密, Me.内容提醒})
         Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvInfo.Location = New System.Drawing.Point(3, 17)
         Me.dgvInfo.MultiSelect = False

@@ -24,7 +24,7 @@ Public Class 内容详细窗口
             HtmlEditor1.ShowToolBar = True
             Timer1.Enabled = True
             Timer1.Interval = 1
-            DateTimePicker1.CustomFormat = "m月d日 ddd"
+            DateTimePicker1.CustomFormat = "M月d日 ddd"
             DateTimePicker1.Format = DateTimePickerFormat.Custom
             If 提醒时间 IsNot Nothing Then
                 DateTimePicker1.Value = CDate(提醒时间)
@@ -88,7 +88,7 @@ Public Class 内容详细窗口
                 是否加密 = True
             End If
             Dim now日志修改时间 = Now
-            Notes_XmlHelper.UpdateRow("update 日志 set 标题='" & TextBox1标题.Text.Trim.Replace("'", "''") & "',时间='" & CStr(now日志修改时间) & "',分类id='" & ComboBox1修改分类.SelectedValue & "',保护=" & 是否加密 & ",提醒=" & 是否提醒 & 提醒text & " where 日志id=" & Button1修改.Tag)
+            Notes_XmlHelper.UpdateRow("update 日志 set 标题='" & TextBox1标题.Text.Trim.Replace("'", "''") & "',时间='" & CStr(now日志修改时间) & "',分类='" & ComboBox1修改分类.Text.Replace("'", "''") & "',分类id='" & ComboBox1修改分类.SelectedValue & "',保护=" & 是否加密 & ",提醒=" & 是否提醒 & 提醒text & " where 日志id=" & Button1修改.Tag)
             Dim 内容string = HtmlEditor1.HTML.ToLower
             If CheckBox1保存图片.Checked Then
                 GetpicListFromText(HtmlEditor1.HTML)
@@ -116,6 +116,7 @@ Public Class 内容详细窗口
                     DataTable日志.Rows(i)("分类id") = ComboBox1修改分类.SelectedValue
                     DataTable日志.Rows(i)("所属分类") = ComboBox1修改分类.Text
                     DataTable日志.Rows(i)("时间") = now日志修改时间
+                    DataTable日志.Rows(i)("内容") = 内容string
                     Exit For
                 End If
             Next

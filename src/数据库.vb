@@ -89,9 +89,10 @@ Public Module Notes_XmlHelper
         Return 执行(ConnString, sql)
     End Function
 
-    '读取分类文件（分类id, 类名）
+    '读取分类文件（分类id, 类名）；先定好表的样子，分类删光后的空文件也读得出空表
     Public Function DataTableSELECT(ByVal 路径 As String) As DataTable
-        Dim ds As New DataSet
+        Dim ds As New DataSet("分类表")
+        ds.Tables.Add("分类").Columns.AddRange({New DataColumn("分类id"), New DataColumn("类名")})
         ds.ReadXml(路径)
         Return ds.Tables(0)
     End Function

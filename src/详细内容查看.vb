@@ -9,7 +9,7 @@ Public Class 详细内容查看
 
     End Sub
 
-    Private Sub Button1修改本内容_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1修改本内容.Click
+    Friend Sub Button1修改本内容_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1修改本内容.Click
         Dim c As New 内容详细窗口
         c.TextBox1标题.Text = Me.Text
         c.TextBox1标题.Tag = Label2dvid.Text
@@ -26,8 +26,7 @@ Public Class 详细内容查看
         Else
             c.CheckBox1提醒.Checked = False
         End If
-        ' The editor gets the rendered page with the font and body wrapper tags, not the raw 内容.
-        c.内容 = Me.WebBrowser1.DocumentText
+        c.内容 = Me.内容
 
         c.Width = Me.Width
         c.Height = Me.Height
@@ -56,8 +55,8 @@ Public Class 详细内容查看
 
     Public Sub 加载内容()
         WebBrowser1.DocumentText = "<font face=""微软雅黑"" size=" & 字体大小 & "><br>" & _
-                   "<body bgcolor=" & 字体颜色 & ">" & _
-                     "<font color=" & 背景颜色 & ">" & _
+                   "<body bgcolor=" & 背景颜色 & ">" & _
+                     "<font color=" & 字体颜色 & ">" & _
                      内容 & "</font></body></font>"
     End Sub
 
