@@ -19,9 +19,10 @@ Public Class 基础测试
         主窗口.TextBox1添加_标题.Text = "试用中的日志"
         主窗口.HtmlEditor1.BodyInnerText = "内容"
         主窗口.ComboBox1添加分类.SelectedIndex = 1
-        主窗口.Button1添加保存.PerformClick()
+        引发(主窗口.Button1添加保存, "OnClick", EventArgs.Empty)
         Assert.Equal(0, 日志行数())
         Assert.Equal("试用中的日志", 主窗口.TextBox1添加_标题.Text)
+        Assert.Contains("隐藏的字符串保持隐藏", File.ReadAllText(Path.Combine(Application.StartupPath, "错误日志.txt")))
     End Sub
 
     <Fact>

@@ -1,13 +1,7 @@
-Imports System.Reflection
 
 '日志：添加、列表与翻页、搜索、分类、查看修改删除、编辑器、到时提醒
 Public Class 日志测试
     Inherits 测试环境
-
-    '调用控件受保护的 OnXxx，事件照程序的 Handles 走到处理程序（窗口不必显示）
-    Private Shared Sub 触发(ByVal 对象 As Object, ByVal 方法 As String, ByVal e As EventArgs)
-        对象.GetType().GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(对象, {e})
-    End Sub
 
     Private Shared Sub 回答输入框(ByVal 文字 As String)
         应答模态窗口(Sub(f)
@@ -24,12 +18,12 @@ Public Class 日志测试
     End Function
 
     Private Sub 翻页(ByVal 项 As ToolStripItem)
-        触发(主窗口.bdnInfo, "OnItemClicked", New ToolStripItemClickedEventArgs(项))
+        引发(主窗口.bdnInfo, "OnItemClicked", New ToolStripItemClickedEventArgs(项))
     End Sub
 
     '点第一行的链接或按钮
     Private Sub 点格(ByVal 列 As String)
-        触发(主窗口.dgvInfo, "OnCellContentClick", New DataGridViewCellEventArgs(主窗口.dgvInfo.Columns(列).Index, 0))
+        引发(主窗口.dgvInfo, "OnCellContentClick", New DataGridViewCellEventArgs(主窗口.dgvInfo.Columns(列).Index, 0))
     End Sub
 
     <Fact>
@@ -101,11 +95,11 @@ Public Class 日志测试
         主窗口.ev("更新列表框数据", Nothing, 1)
         Dim 结果 = Function() String.Join(",", DataTable日志.Rows.Cast(Of DataRow).Select(Function(r) r("标题")))
         Dim 搜 = Function()
-                    触发(主窗口.Button确定搜索, "OnClick", EventArgs.Empty)
+                    引发(主窗口.Button确定搜索, "OnClick", EventArgs.Empty)
                     Return 结果()
                 End Function
         主窗口.TextBox关键字.Text = "春"
-        触发(主窗口.TextBox关键字, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        引发(主窗口.TextBox关键字, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
         Assert.Equal("春天", 结果())
         主窗口.CheckBox1搜索内容.Checked = True
         Assert.Equal("夏天,春天", 搜())
@@ -134,7 +128,7 @@ Public Class 日志测试
         写日志("周报", "工作", False, "0", "")
         Dim 类名 = Function() String.Join(",", Notes_XmlHelper.DataTableSELECT(xmlPath分类).Rows.Cast(Of DataRow).Select(Function(r) r("分类id") & r("类名")))
         回答输入框("读书")
-        触发(主窗口.Button1添加新分类, "OnClick", EventArgs.Empty)
+        引发(主窗口.Button1添加新分类, "OnClick", EventArgs.Empty)
         回答输入框(" ")
         主窗口.添加分类ToolStripMenuItem.PerformClick()
         Assert.Equal("1写日记,2工作,3生活,4读书", 类名())
@@ -220,14 +214,14 @@ Public Class 日志测试
     Public Sub 编辑器_小图切换工具条_网络文章在空页面时不动编辑器()
         Dim 原样 As Boolean = 主窗口.HtmlEditor1.ShowToolBar
         For Each 图 As PictureBox In {主窗口.PictureBox1, 主窗口.PictureBox2, 主窗口.PictureBox4}
-            触发(图, "OnClick", EventArgs.Empty)
+            引发(图, "OnClick", EventArgs.Empty)
             Assert.NotEqual(原样, 主窗口.HtmlEditor1.ShowToolBar)
             原样 = 主窗口.HtmlEditor1.ShowToolBar
         Next
         主窗口.HtmlEditor1.HTML = "<p>草稿</p>"
-        触发(主窗口.Button1添加_网络文章, "OnClick", EventArgs.Empty)
+        引发(主窗口.Button1添加_网络文章, "OnClick", EventArgs.Empty)
         Assert.True(主窗口.Timer4浏览器转本地.Enabled)
-        触发(主窗口.Timer4浏览器转本地, "OnTick", EventArgs.Empty)
+        引发(主窗口.Timer4浏览器转本地, "OnTick", EventArgs.Empty)
         Assert.False(主窗口.Timer4浏览器转本地.Enabled)
         Assert.Equal("<p>草稿</p>", 主窗口.HtmlEditor1.HTML)
     End Sub
@@ -238,7 +232,7 @@ Public Class 日志测试
         提醒日志表.Rows.Clear()
         提醒日志表.Rows.Add(1, "到了", Now.AddMinutes(-1))
         提醒日志表.Rows.Add(2, "还早", Now.AddHours(1))
-        触发(主窗口.Timer检测日志提醒, "OnTick", EventArgs.Empty)
+        引发(主窗口.Timer检测日志提醒, "OnTick", EventArgs.Empty)
         Assert.Equal("还早", 提醒日志表.Rows.Cast(Of DataRow).Single()("标题"))
         Dim 通知 As Form = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Text = "日志提醒")
         Assert.Equal("到了", 通知.Controls(0).Text)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Drawing
 
 Public Class 日程便签测试
@@ -14,12 +13,7 @@ Public Class 日程便签测试
 
     '像用户点了表格里的按钮一样引发 CellContentClick
     Private Sub 点(ByVal 表格 As DataGridView, ByVal 列 As String, ByVal 行 As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(表格, {New DataGridViewCellEventArgs(表格.Columns(列).Index, 行)})
-    End Sub
-
-    '主窗口没有显示时 PerformClick 不起作用：直接引发 Click
-    Private Sub 单击(ByVal 项 As Object)
-        项.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(项, {EventArgs.Empty})
+        引发(表格, "OnCellContentClick", New DataGridViewCellEventArgs(表格.Columns(列).Index, 行))
     End Sub
 
     Private Function 列值(ByVal 表格 As DataGridView, ByVal 列 As String) As String()
@@ -36,7 +30,7 @@ Public Class 日程便签测试
                    已保存 = True
                    d.Close()
                End Sub)
-        单击(主窗口.Button添加日程)
+        引发(主窗口.Button添加日程, "OnClick", EventArgs.Empty)
         Assert.True(已保存)
         Assert.Equal(0, 主库("select * from 日程").Rows.Count)
     End Sub
@@ -89,20 +83,20 @@ Public Class 日程便签测试
         加日程("周报", #3/5/2024 9:00:00 AM#, "", 1)
         加日程("月报", #4/1/2024 9:00:00 AM#, "每月", 1)
         主窗口.TextBox1日程搜索内容.Text = "周"
-        单击(主窗口.Button1日程搜索确定)
+        引发(主窗口.Button1日程搜索确定, "OnClick", EventArgs.Empty)
         Assert.Equal({"周会", "周报"}, 列值(主窗口.DataGridView1日程, "日程内容"))
         主窗口.TextBox1日程搜索内容.Text = ""
         主窗口.DateTimePicker1日程搜索开始时间.Value = #3/2/2024#
         主窗口.DateTimePicker1日程搜索开始时间.Checked = True
         主窗口.DateTimePicker2日程搜索结束时间.Value = #3/31/2024#
         主窗口.DateTimePicker2日程搜索结束时间.Checked = True
-        单击(主窗口.Button1日程搜索确定)
+        引发(主窗口.Button1日程搜索确定, "OnClick", EventArgs.Empty)
         Assert.Equal({"周报"}, 列值(主窗口.DataGridView1日程, "日程内容"))
         主窗口.DateTimePicker1日程搜索开始时间.Checked = False
         主窗口.DateTimePicker2日程搜索结束时间.Checked = False
         主窗口.CheckBox1日程搜索完成.Checked = True
         主窗口.CheckBox1日程搜索提醒.Checked = True
-        单击(主窗口.Button1日程搜索确定)
+        引发(主窗口.Button1日程搜索确定, "OnClick", EventArgs.Empty)
         主窗口.CheckBox1日程搜索完成.Checked = False
         主窗口.CheckBox1日程搜索提醒.Checked = False
         Assert.Equal({"月报"}, 列值(主窗口.DataGridView1日程, "日程内容"))
@@ -150,10 +144,10 @@ Public Class 日程便签测试
     <Fact>
     Public Sub 备忘录保存到文件并由托盘菜单打开()
         主窗口.RichTextBox1备忘录.Text = "买牛奶" & vbLf & "交电费"
-        单击(主窗口.Button保存备忘录)
+        引发(主窗口.Button保存备忘录, "OnClick", EventArgs.Empty)
         Assert.Equal("买牛奶" & vbLf & "交电费", File.ReadAllText(Application.StartupPath & "\备忘录.txt"))
         主窗口.TabControl1.SelectedIndex = 0
-        单击(主窗口.备忘录ToolStripMenuItem)
+        引发(主窗口.备忘录ToolStripMenuItem, "OnClick", EventArgs.Empty)
         Assert.Same(主窗口.TabPage1备忘录, 主窗口.TabControl1.SelectedTab)
         主窗口.Hide()
         File.Delete(Application.StartupPath & "\备忘录.txt")
@@ -171,7 +165,7 @@ Public Class 日程便签测试
                    d.Button1确定添加.PerformClick()
                    d.Close()
                End Sub)
-        单击(主窗口.Button1添加便签纸)
+        引发(主窗口.Button1添加便签纸, "OnClick", EventArgs.Empty)
         Dim r As DataRow = 主库("select * from 便签纸").Rows(0)
         Assert.Equal(1, 主库("select * from 便签纸").Rows.Count)
         Assert.Equal({"#FFFF80", "#0000FF", "2", "1"}, {r("背景颜色"), r("字体颜色"), r("便签样式").ToString, r("嵌入").ToString})

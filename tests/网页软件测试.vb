@@ -29,12 +29,13 @@ Public Class 网页软件测试
     <Fact>
     Public Sub 网络新闻菜单点两次先加标签再去掉()
         Dim 页 As TabPage = 主窗口.TabPage1网络新闻
-        主窗口.TabControl1.TabPages.Remove(页)
+        Assert.False(主窗口.TabControl1.TabPages.Contains(页))
+        主窗口.Show()
         主窗口.网络新闻ToolStripMenuItem.PerformClick()
         Assert.Same(页, 主窗口.TabControl1.SelectedTab)
         主窗口.网络新闻ToolStripMenuItem.PerformClick()
+        主窗口.Hide()
         Assert.False(主窗口.TabControl1.TabPages.Contains(页))
-        主窗口.TabControl1.TabPages.Add(页)
     End Sub
 
     <Fact>
