@@ -1,5 +1,4 @@
 ' Stand-in for the Sonic HtmlEditor control (Sonic.HtmlEditor.HtmlEditor): a plain text box holding the HTML source.
-Option Strict On
 
 Imports System.Text.RegularExpressions
 Imports System.Windows.Forms

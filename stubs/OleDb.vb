@@ -12,7 +12,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements IDisposable
         Public Property ConnectionString As String = ""
         Friend Inner As SqliteConnection
         Public Sub New()
@@ -49,9 +48,6 @@ Namespace Global.System.Data.OleDb
             Inner?.Dispose()
             Inner = Nothing
         End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
-        End Sub
     End Class
 
     Public Class OleDbParameterCollection
@@ -61,22 +57,12 @@ Namespace Global.System.Data.OleDb
             Items.Add(p)
             Return p
         End Function
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Items.Count
-            End Get
-        End Property
-        Public Sub Clear()
-            Items.Clear()
-        End Sub
     End Class
 
     Public Class OleDbCommand
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
         Public ReadOnly Property Parameters As New OleDbParameterCollection
-        Public Sub New()
-        End Sub
         Public Sub New(sql As String, conn As OleDbConnection)
             CommandText = sql : Connection = conn
         End Sub
@@ -89,9 +75,6 @@ Namespace Global.System.Data.OleDb
             Using c = Build()
                 Return c.ExecuteScalar()
             End Using
-        End Function
-        Public Function ExecuteReader() As DbDataReader
-            Return Build().ExecuteReader()
         End Function
         ' Rewrites every ? and @name outside quotes to ?, @@IDENTITY to last_insert_rowid(),
         ' and binds the values in the order they were added.
@@ -133,14 +116,8 @@ Namespace Global.System.Data.OleDb
         Public Sub New(sql As String, conn As OleDbConnection)
             cmd = New OleDbCommand(sql, conn)
         End Sub
-        Public Sub New(cmd As OleDbCommand)
-            Me.cmd = cmd
-        End Sub
         Public Function Fill(table As DataTable) As Integer
             Return Run(Function(a) a.Fill(table))
-        End Function
-        Public Function Fill(ds As DataSet) As Integer
-            Return Run(Function(a) a.Fill(ds)) ' into the table named "Table"
         End Function
         Private Function Run(fill As Func(Of SqliteDataAdapter, Integer)) As Integer
             Dim wasClosed As Boolean = cmd.Connection.State = ConnectionState.Closed

@@ -1,5 +1,4 @@
 ' Stand-in for the Windows Script Host shortcut objects (IWshRuntimeLibrary.WshShell / IWshShortcut): no COM, it reads and writes .lnk files itself (MS-SHLLINK format).
-Option Strict On
 
 Imports System.IO
 Imports System.Text
@@ -14,23 +13,18 @@ Namespace Global.IWshRuntimeLibrary
         End Function
     End Class
     Public Class IWshShortcut
-        Private Const HasLinkTargetIDList As Integer = &H1, HasLinkInfo As Integer = &H2, HasName As Integer = &H4
-        Private Const HasWorkingDir As Integer = &H10, HasIconLocation As Integer = &H40, IsUnicode As Integer = &H80
+        Private Const HasLinkTargetIDList As Integer = &H1, HasLinkInfo As Integer = &H2, HasWorkingDir As Integer = &H10, IsUnicode As Integer = &H80
         Public ReadOnly Property FullName As String
         Public Property TargetPath As String = ""
-        Public Property Description As String = ""
         Public Property WorkingDirectory As String = ""
-        Public Property IconLocation As String = ""
         Public Sub New(fullName As String)
             Me.FullName = fullName
         End Sub
-        ''' <summary>Writes the .lnk file: header, LinkInfo with the local base path, then the optional strings.</summary>
+        ''' <summary>Writes the .lnk file: header, LinkInfo with the local base path, then the working directory.</summary>
         Public Sub Save()
             Dim flags As Integer = IsUnicode
             If TargetPath <> "" Then flags = flags Or HasLinkInfo
-            If Description <> "" Then flags = flags Or HasName
             If WorkingDirectory <> "" Then flags = flags Or HasWorkingDir
-            If IconLocation <> "" Then flags = flags Or HasIconLocation
             Using w As New BinaryWriter(File.Create(FullName))
                 ' ShellLinkHeader (76 bytes): size, CLSID, flags, attributes/times/size/icon all 0, ShowCommand 1, no hot key.
                 w.Write(&H4C)
@@ -58,16 +52,14 @@ Namespace Global.IWshRuntimeLibrary
                     w.Write(uni)
                     w.Write(CShort(0))
                 End If
-                For Each s As String In {Description, WorkingDirectory, IconLocation}
-                    If s <> "" Then
-                        w.Write(CUShort(s.Length))
-                        w.Write(Encoding.Unicode.GetBytes(s))
-                    End If
-                Next
+                If WorkingDirectory <> "" Then
+                    w.Write(CUShort(WorkingDirectory.Length))
+                    w.Write(Encoding.Unicode.GetBytes(WorkingDirectory))
+                End If
                 w.Write(0)
             End Using
         End Sub
-        ''' <summary>Reads the target and the optional strings from the .lnk file; a damaged file leaves what could not be read empty.</summary>
+        ''' <summary>Reads the target and the working directory from the .lnk file; a damaged file leaves what could not be read empty.</summary>
         Friend Sub Load()
             Dim b() As Byte = File.ReadAllBytes(FullName)
             If b.Length < 76 OrElse BitConverter.ToInt32(b, 0) <> &H4C Then Return
@@ -86,15 +78,12 @@ Namespace Global.IWshRuntimeLibrary
                     End If
                     pos += BitConverter.ToInt32(b, pos)
                 End If
-                ' StringData in its fixed order: name, relative path, working dir, arguments, icon location.
-                For Each bit As Integer In {HasName, &H8, HasWorkingDir, &H20, HasIconLocation}
+                ' StringData in its fixed order: name, relative path, working dir (the rest is not read).
+                For Each bit As Integer In {&H4, &H8, HasWorkingDir}
                     If (flags And bit) <> 0 Then
                         Dim size As Integer = BitConverter.ToUInt16(b, pos) * If(unicode, 2, 1)
-                        Dim s As String = If(unicode, Encoding.Unicode, Encoding.Default).GetString(b, pos + 2, size)
+                        If bit = HasWorkingDir Then WorkingDirectory = If(unicode, Encoding.Unicode, Encoding.Default).GetString(b, pos + 2, size)
                         pos += 2 + size
-                        If bit = HasName Then Description = s
-                        If bit = HasWorkingDir Then WorkingDirectory = s
-                        If bit = HasIconLocation Then IconLocation = s
                     End If
                 Next
             Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is IndexOutOfRangeException
