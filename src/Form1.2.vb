@@ -51,11 +51,20 @@ Partial Public Class Form1
             ToolStripStatusLabel2注册程序.Visible = Not 已注册
             程序注册ToolStripMenuItem.Visible = Not 已注册
             读取全部列表()
-            '可选的标签页只在设置中的开关打开时留在视图中
-            For Each 页 As TabPage In {TabPage1网络新闻, TabPage1特价机票, TabPage1淘宝购物, TabPage1网址收藏夹, TabPage1我的软件}
-                Dim 名 As String = 页.Name.Replace("TabPage1", "")
-                If 读取设置(名, "添加" & 名, PubPublic) <> "1" Then TabControl1.TabPages.Remove(页)
+            '可选的标签页只在设置中的开关打开时留在视图中，菜单文字照开关写
+            Dim 页() As TabPage = {TabPage1网络新闻, TabPage1特价机票, TabPage1淘宝购物, TabPage1网址收藏夹, TabPage1我的软件}
+            Dim 菜单() As ToolStripMenuItem = {网络新闻ToolStripMenuItem, 特价机票ToolStripMenuItem, 淘宝购物ToolStripMenuItem, 网址收藏夹ToolStripMenuItem, 我的软件ToolStripMenuItem1}
+            For i As Integer = 0 To 页.Length - 1
+                Dim 名 As String = 页(i).Name.Replace("TabPage1", "")
+                Dim 开 As Boolean = 读取设置(名, "添加" & 名, PubPublic) = "1"
+                菜单(i).Text = IIf(开, "删除", "添加") & 名
+                If Not 开 Then TabControl1.TabPages.Remove(页(i))
             Next
+            '天气预报面板照开关：显示时标签控件让出面板的高度
+            Dim 显示天气 As Boolean = 读取设置("天气预报", "显示天气预报", PubPublic) = "1"
+            天气预报ToolStripMenuItem.Text = IIf(显示天气, "隐藏天气预报", "显示天气预报")
+            WebBrowser2天气预报.Visible = 显示天气
+            If 显示天气 Then TabControl1.Height -= WebBrowser2天气预报.Height
             If File.Exists(Application.StartupPath & "\备忘录.txt") Then RichTextBox1备忘录.Text = File.ReadAllText(Application.StartupPath & "\备忘录.txt", System.Text.Encoding.UTF8)
             日程定时提醒()
             Timer检测日志提醒.Enabled = True

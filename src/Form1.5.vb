@@ -205,7 +205,7 @@ Partial Public Class Form1
     Private Sub 简易收集器ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 简易收集器ToolStripMenuItem1.Click
         Try
             Try
-                If Not (My.Computer.FileSystem.FileExists("枚")) Then
+                If Not (My.Computer.FileSystem.FileExists("枚.exe")) Then
                     cls_ip.onerror3(cls_ip.apppath & "枚.exe", "")
                 End If
                 cls_ip.clickopen("枚.exe")

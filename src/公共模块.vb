@@ -253,9 +253,13 @@ Public Module 公共模块
 #End Region
 
 #Region "日程与便签"
-    '重新读取日程表格
+    '重新读取日程表格，按日期时间排序（开始时间存的是文本）
     Public Sub 刷新日程表格()
-        绑定表格(Form1主窗口.DataGridView1日程, 数据库连接串.DataTable("select id as 日程id,标题 as 日程内容,开始时间 as 日程时间,提醒 as 日程提醒,iif(完成=1,'已完成','完成') as 日程是否完成,iif(完成=1,'已完成','未完成') as 日程是否完成1 from 日程 order by 开始时间"))
+        Dim dt As DataTable = 数据库连接串.DataTable("select id as 日程id,标题 as 日程内容,开始时间 as 日程时间,提醒 as 日程提醒,iif(完成=1,'已完成','完成') as 日程是否完成,iif(完成=1,'已完成','未完成') as 日程是否完成1 from 日程")
+        dt.Columns.Add("排序时间", GetType(Date))
+        For Each r As DataRow In dt.Rows : r("排序时间") = CDate(r("日程时间")) : Next
+        dt.DefaultView.Sort = "排序时间"
+        绑定表格(Form1主窗口.DataGridView1日程, dt.DefaultView.ToTable)
     End Sub
 
     '设计器的列没有 DataPropertyName：按列名绑定，不另生成列

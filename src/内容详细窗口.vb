@@ -89,7 +89,7 @@ Public Class 内容详细窗口
             End If
             Dim now日志修改时间 = Now
             Notes_XmlHelper.UpdateRow("update 日志 set 标题='" & TextBox1标题.Text.Trim.Replace("'", "''") & "',时间='" & CStr(now日志修改时间) & "',分类='" & ComboBox1修改分类.Text.Replace("'", "''") & "',分类id='" & ComboBox1修改分类.SelectedValue & "',保护=" & 是否加密 & ",提醒=" & 是否提醒 & 提醒text & " where 日志id=" & Button1修改.Tag)
-            Dim 内容string = HtmlEditor1.HTML.ToLower
+            Dim 内容string = HtmlEditor1.HTML
             If CheckBox1保存图片.Checked Then
                 GetpicListFromText(HtmlEditor1.HTML)
                 For i = 0 To Form1主窗口.ListBox1网络地址.Items.Count - 1

@@ -13,14 +13,14 @@ Public Class 嵌入桌面便签纸
     '背景、字体的 "#RRGGBB" 文本，为空表示未设置，保持默认颜色
     Public 背景1 As String = ""
     Public 字体1 As String = ""
-    '针头样式序号（便签纸中针头下拉框的 SelectedIndex）
+    '针头样式序号（便签纸中针头下拉框的 SelectedIndex），针头按该项名字的颜色画
     Public 针头 As Integer = 0
     '位置X、位置Y 都为 0 时随机放在屏幕工作区内
     Public 位置X As Integer = 0
     Public 位置Y As Integer = 0
 
-    Private Shared ReadOnly 针头符号() As String = {"●", "◆", "★", "▲", "■", "♥"}
-    Private Shared ReadOnly 针头颜色() As Color = {Color.Red, Color.RoyalBlue, Color.DarkOrange, Color.ForestGreen, Color.Purple, Color.DeepPink}
+    Private Shared ReadOnly 针头颜色() As Color = {Color.Red, Color.Red, Color.Green, Color.Green, Color.Orange, Color.Blue, Color.Purple, Color.White, Color.Gray, Color.Yellow,
+        Color.White, Color.Yellow, Color.Orange, Color.Red, Color.Blue, Color.Green, Color.Purple, Color.Red, Color.Orange, Color.OrangeRed, Color.Blue, Color.Green, Color.Green, Color.Pink, Color.White, Color.Yellow}
     Private Shared ReadOnly 随机数 As New Random()
     Private 拖动偏移 As Size
 
@@ -35,9 +35,7 @@ Public Class 嵌入桌面便签纸
                 Me.ForeColor = 字体
                 TextBox1内容.ForeColor = 字体
             End If
-            Dim n As Integer = Math.Max(0, 针头) Mod 针头符号.Length
-            Label1针头.Text = 针头符号(n)
-            Label1针头.ForeColor = 针头颜色(n)
+            Label1针头.ForeColor = 针头颜色(Math.Max(0, 针头) Mod 针头颜色.Length)
 
             Dim 区域 As Rectangle
             Dim x As Integer = 位置X

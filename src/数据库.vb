@@ -136,7 +136,7 @@ Public Module 剑儿
             页面.AppendFormat("<li><a href=""{0}"" target=""_blank"">{1}</a> <a href=""http://myurl/更新网址/{2}"" target=""_blank"">修改</a> <a href=""http://myurl/删除网址/{2}"" target=""_blank"">删除</a></li>", r("网址"), Net.WebUtility.HtmlEncode(r("名称").ToString), r("renvonex"))
         Next
         页面.Append("</ul><a href=""http://myurl/添加到网址收藏夹"" target=""_blank"">添加网址</a></body></html>")
-        File.WriteAllText(Application.StartupPath & "\iee_press.htm", 页面.ToString)
+        File.WriteAllText(Application.StartupPath & "\iee_press.htm", 页面.ToString, Text.Encoding.Default)
         Form1主窗口.WebBrowser2网址收藏夹.DocumentText = 页面.ToString
     End Sub
 

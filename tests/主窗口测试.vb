@@ -47,6 +47,28 @@ Public Class 主窗口测试
     End Sub
 
     <Fact>
+    Public Sub 载入时天气预报面板与标签菜单照开关_隐藏后标签控件回到原高()
+        主窗口.Show()
+        Dim 高度 As Integer = 主窗口.TabControl1.Height
+        Try
+            主窗口.Form1_Load(主窗口, EventArgs.Empty)
+            Assert.Equal({"显示天气预报", "添加网络新闻"}, {主窗口.天气预报ToolStripMenuItem.Text, 主窗口.网络新闻ToolStripMenuItem.Text})
+            Assert.False(主窗口.WebBrowser2天气预报.Visible)
+            写入设置("天气预报", "显示天气预报", "1", PubPublic)
+            写入设置("网络新闻", "添加网络新闻", "1", PubPublic)
+            主窗口.Form1_Load(主窗口, EventArgs.Empty)
+            Assert.Equal({"隐藏天气预报", "删除网络新闻"}, {主窗口.天气预报ToolStripMenuItem.Text, 主窗口.网络新闻ToolStripMenuItem.Text})
+            Assert.True(主窗口.WebBrowser2天气预报.Visible)
+            Assert.Equal(高度 - 主窗口.WebBrowser2天气预报.Height, 主窗口.TabControl1.Height)
+            主窗口.天气预报ToolStripMenuItem.PerformClick()
+            Assert.False(主窗口.WebBrowser2天气预报.Visible)
+            Assert.Equal(高度, 主窗口.TabControl1.Height)
+        Finally
+            主窗口.Hide()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 关闭窗口缩到托盘_返回系统带回_退出系统答否不退出()
         主窗口.Show()
         主窗口.Close()

@@ -179,6 +179,7 @@ Public Class 日志测试
                        Dim c As 内容详细窗口 = f
                        原内容 = c.HtmlEditor1.HTML
                        c.TextBox1标题.Text = "新标题"
+                       c.HtmlEditor1.HTML = "<p>More TEXT Here</p>"
                        c.CheckBox1提醒.Checked = True
                        c.Button1修改.PerformClick()
                    End Sub)
@@ -188,6 +189,7 @@ Public Class 日志测试
         Assert.Equal("新标题", 行("标题"))
         Assert.Equal("1", 行("提醒").ToString)
         Assert.Equal("工作", 行("分类"))
+        Assert.Equal("<p>More TEXT Here</p>", 数据库连接串.查询(Notes_XmlHelper.ConnString, "select 内容 from 内容表").Rows(0)(0))
         Assert.Equal("新标题", 主窗口.dgvInfo.Rows(0).Cells("内容标题").Value)
         Assert.Equal("新标题", 主窗口.DataGridView1日志提醒.Rows(0).Cells("提醒日志标题").Value)
         提醒日志表.Rows.Clear()

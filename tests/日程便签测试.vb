@@ -58,8 +58,8 @@ Public Class 日程便签测试
 
     <Fact>
     Public Sub 完成与删除日程并按种类列出提醒()
-        加日程("甲", #1/2/2024#, "每日")
-        加日程("乙", #1/3/2024#, "每月")
+        加日程("乙", #1/5/2027#, "每月")
+        加日程("甲", #12/20/2026#, "每日")
         刷新日程表格()
         日程表格()
         Assert.Equal({"甲", "乙"}, 列值(主窗口.DataGridView1日程, "日程内容"))
@@ -174,6 +174,7 @@ Public Class 日程便签测试
         Dim 桌面 As 嵌入桌面便签纸 = 便签总数组(0)
         Assert.Equal(Color.FromArgb(255, 255, 128).ToArgb, 桌面.TextBox1内容.BackColor.ToArgb)
         Assert.Equal(Color.Blue.ToArgb, 桌面.TextBox1内容.ForeColor.ToArgb)
+        Assert.Equal({"●", Color.Green.Name}, {桌面.Label1针头.Text, 桌面.Label1针头.ForeColor.Name})
         桌面.Close()
         便签总数组.Clear()
     End Sub
