@@ -99,9 +99,8 @@ Partial Public Class Form1
                     ' and for the reminder grid.
                     kdlx = x("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
                     If kdlx > 0 Then
-                        ' Only a reminder whose year, month and hour equal the current ones goes
-                        ' into the live reminder grid. The day is not compared.
-                        If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Year = Now.Year And DateTimePicker1添加日志提醒日期.Value.Month = Now.Month And DateTimePicker1添加日志提醒日期.Value.Hour = Now.Hour Then 提醒日志表.Rows.Add(kdlx, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
+                        ' Only a reminder for today goes into the live reminder grid.
+                        If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Date = Today Then 提醒日志表.Rows.Add(kdlx, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
                         Dim je As String = HtmlEditor1.HTML
                         If CheckBox1添加保存图片.Checked = True Then
                             保存网络图片(HtmlEditor1.HTML)
@@ -115,7 +114,7 @@ Partial Public Class Form1
                         ' plain HTML and would find nothing in ciphertext. 日志密码 goes through 解密字符串
                         ' before it is used as the key.
                         If Strb Then je = 加密字符串(je, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
-                        Dim comm_Log As New OleDbConnection
+                        Using comm_Log As New OleDbConnection
                         comm_Log.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
                         comm_Log.Open()
                         ' OLE DB parameters bind by position, so the AddWithValue calls must
@@ -124,7 +123,7 @@ Partial Public Class Form1
                         ch189.Parameters.AddWithValue("@id", kdlx)
                         ch189.Parameters.AddWithValue("@内容", je)
                         ch189.ExecuteNonQuery()
-                        comm_Log.Close()
+                        End Using
                         ev("更新列表框数据", Nothing, 1)
                         读取日志("")
                         ' The inputs are cleared only after both inserts succeed. An exception
@@ -141,7 +140,7 @@ Partial Public Class Form1
                 Dim kdlxdf As Integer
                 kdlxdf = x("insert into 日志 (提醒说明,标题,分类,保护,提醒) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
                 If kdlxdf > 0 Then
-                    If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Year = Now.Year And DateTimePicker1添加日志提醒日期.Value.Month = Now.Month And DateTimePicker1添加日志提醒日期.Value.Hour = Now.Hour Then 提醒日志表.Rows.Add(kdlxdf, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
+                    If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Date = Today Then 提醒日志表.Rows.Add(kdlxdf, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
                     Dim jsdoo As String = HtmlEditor1.HTML
                     If CheckBox1添加保存图片.Checked = True Then
                         保存网络图片(HtmlEditor1.HTML)
@@ -150,7 +149,7 @@ Partial Public Class Form1
                         Next
                     End If
                     If Strb Then jsdoo = 加密字符串(jsdoo, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
-                    Dim comm_Log As New OleDbConnection
+                    Using comm_Log As New OleDbConnection
                     comm_Log.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
                     comm_Log.Open()
                     Dim ch1789 As New OleDbCommand("insert into 日志内容 (id,内容) values(@id,@内容)", comm_Log)
@@ -158,7 +157,7 @@ Partial Public Class Form1
                     ch1789.Parameters.AddWithValue("@id", kdlxdf)
                     ch1789.Parameters.AddWithValue("@内容", jsdoo)
                     ch1789.ExecuteNonQuery()
-                    comm_Log.Close()
+                    End Using
 
                     ev("更新列表框数据", Nothing, 1)
                     读取日志("")
@@ -171,7 +170,8 @@ Partial Public Class Form1
             PictureBox1添加内容等待.Visible = False
 
         Catch ex As Exception
-
+            PictureBox1添加内容等待.Visible = False
+            FormStyle.Show("保存失败：" & ex.Message, "警告", "保存内容", PubPublic)
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try
     End Sub
@@ -236,6 +236,7 @@ Partial Public Class Form1
             Dim v As SolidBrush = New SolidBrush(dgvInfo.RowHeadersDefaultCellStyle.ForeColor)
             ' Writes a 1-based row number into the row header, offset 20 px right and 4 px down.
             e.Graphics.DrawString(((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture)), dgvInfo.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
+            v.Dispose()
 
             ' The marks are fixed images (each My.Resources call gives a new Bitmap, and setting a
             ' cell to a new value repaints the row, which painted again for ever). An image cell

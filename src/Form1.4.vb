@@ -159,9 +159,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripStatusLabel2万年历_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel2万年历.Click
         Try
-            ' This relative path resolves against the current working directory, which need not be
-            ' Application.StartupPath.
-            If My.Computer.FileSystem.FileExists("Accessory\万年历\万年历.EXE") = False Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Accessory\万年历\万年历.EXE") = False Then
                 FormStyle.Information(InformationHeader & "发现您缺少文件。" & vbCrLf & _
                                       "请将[Accessory]文件夹拷贝到软件根目录下。" & vbCrLf & _
                                       "拷贝后，请重启能使用吧软件并再单击该按钮。", "反馈信息")
@@ -179,7 +177,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ToolStripStatusLabel2九九表_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If My.Computer.FileSystem.FileExists("Accessory\桌面工具箱(汉化版)\ggbox.exe") = False Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Accessory\桌面工具箱(汉化版)\ggbox.exe") = False Then
                 FormStyle.Information(InformationHeader & "发现您缺少文件。" & vbCrLf & _
                                       "请将[Accessory]文件夹拷贝到软件根目录下。" & vbCrLf & _
                                       "拷贝后，请重启能使用吧软件并再单击该按钮。", "反馈信息")
@@ -192,7 +190,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripStatusLabel2计算器_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            If My.Computer.FileSystem.FileExists("Accessory\小计算器.exe") = False Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Accessory\小计算器.exe") = False Then
                 FormStyle.Information(InformationHeader & "发现您缺少文件。" & vbCrLf & _
                                       "请将[Accessory]文件夹拷贝到软件根目录下。" & vbCrLf & _
                                       "拷贝后，请重启能使用吧软件并再单击该按钮。", "反馈信息")
@@ -208,7 +206,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub 查看_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            If My.Computer.FileSystem.FileExists("Accessory\时间停止\快捷功能缩略图.PNG") = False Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Accessory\时间停止\快捷功能缩略图.PNG") = False Then
                 FormStyle.Information(InformationHeader & "发现您缺少文件。" & vbCrLf & _
                                       "请将[Accessory]文件夹拷贝到软件根目录下。" & vbCrLf & _
                                       "拷贝后，请重启能使用吧软件并再单击该按钮。", "反馈信息")
@@ -230,7 +228,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripStatusLabel2时间停止_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            If My.Computer.FileSystem.FileExists("Accessory\时间停止\时间停止.exe") = False Then
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "\Accessory\时间停止\时间停止.exe") = False Then
                 FormStyle.Information(InformationHeader & "发现您缺少文件。" & vbCrLf & _
                                       "请将[Accessory]文件夹拷贝到软件根目录下。" & vbCrLf & _
                                       "拷贝后，请重启能使用吧软件并再单击该按钮。", "反馈信息")

@@ -48,12 +48,14 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            e.Cancel = True
+            错误信息提示(ex.Message)
         End Try
     End Sub
 
     Private Sub 头条ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            If Not (My.Computer.FileSystem.FileExists("tt.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "tt.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "tt.exe", "未找到啊啊啊啊啊啊啊啊")
             End If
             cls_ip.clickopen("tt.exe")
@@ -63,10 +65,10 @@ Partial Public Class Form1
 
     Private Sub IEToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IEToolStripMenuItem1.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("HeiKE.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "HeiKE.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "HeiKE.exe", "未黑客程序")
             End If
-            System.Diagnostics.Process.Start("HeiKE.exe")
+            System.Diagnostics.Process.Start(cls_ip.apppath & "HeiKE.exe")
             cls_ip.clickopen("未黑客程序")
         Catch ex As Exception
         End Try
@@ -74,7 +76,7 @@ Partial Public Class Form1
 
     Private Sub 快速进程查看器ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 快速进程查看器ToolStripMenuItem.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("ps.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "ps.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "ps.exe", "")
             End If
             cls_ip.clickopen("ps.exe")
@@ -84,7 +86,7 @@ Partial Public Class Form1
 
     Private Sub 快速工具集ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 快速工具集ToolStripMenuItem.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("ce.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "ce.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "ce.exe", "")
             End If
             cls_ip.clickopen("ce.exe")
@@ -94,7 +96,7 @@ Partial Public Class Form1
 
     Private Sub IEToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IEToolStripMenuItem.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("IE.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "IE.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "IE.exe", "")
             End If
             cls_ip.clickopen("IE.exe")
@@ -104,7 +106,7 @@ Partial Public Class Form1
 
     Private Sub 屏幕截屏工具ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 屏幕截屏工具ToolStripMenuItem.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("yi.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "yi.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "yi.exe", "未找到屏幕通程序")
             End If
             cls_ip.clickopen("yi.exe")
@@ -114,7 +116,7 @@ Partial Public Class Form1
 
     Private Sub 万年历ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 万年历ToolStripMenuItem2.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("wn.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "wn.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "wn.exe", "未打开PicSew程序")
             End If
             cls_ip.clickopen("wn.exe")
@@ -124,7 +126,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripSeparator1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripSeparator1.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("kia.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "kia.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "kia.exe", "未找到Chrome程序")
             End If
             cls_ip.clickopen("kia.exe")
@@ -134,7 +136,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("xya.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "xya.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "xya.exe", "未找到俺不喜欢（）")
             End If
             cls_ip.clickopen("xya.exe")
@@ -144,7 +146,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem29_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("ba.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "ba.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "ba.exe", "未找到https://baidu.com/")
             End If
             cls_ip.clickopen("ba.exe")
@@ -154,50 +156,50 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("bin/手机号码查询.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "bin/手机号码查询.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "bin/手机号码查询.exe", "未找到icon文件夹图标小软件")
             End If
-            cls_ip.clickopen("手机号码查询.exe")
+            cls_ip.clickopen("bin/手机号码查询.exe")
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem31.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("tyu.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "tyu.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "tyu.exe", "易班网收藏夹")
             End If
-            cls_ip.clickopen("易班网收藏夹.exe")
+            cls_ip.clickopen("tyu.exe")
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem32_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("XLi.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "XLi.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "XLi.exe", "雷锋网")
             End If
-            cls_ip.clickopen("雷锋网.exe")
+            cls_ip.clickopen("XLi.exe")
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub 微博ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            If Not (My.Computer.FileSystem.FileExists("we.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "we.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "we.exe", "微博热度版+在线听歌+可播放视频和插图")
             End If
-            cls_ip.clickopen("weibo.exe")
+            cls_ip.clickopen("we.exe")
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem27.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("tuc.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "tuc.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "tuc.exe", "")
             End If
-            cls_ip.clickopen("")
+            cls_ip.clickopen("tuc.exe")
         Catch ex As Exception
         End Try
     End Sub
@@ -205,7 +207,7 @@ Partial Public Class Form1
     Private Sub 简易收集器ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 简易收集器ToolStripMenuItem1.Click
         Try
             Try
-                If Not (My.Computer.FileSystem.FileExists("枚.exe")) Then
+                If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "枚.exe")) Then
                     cls_ip.onerror3(cls_ip.apppath & "枚.exe", "")
                 End If
                 cls_ip.clickopen("枚.exe")
@@ -217,10 +219,10 @@ Partial Public Class Form1
 
     Private Sub ToolStripMenuItem8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
         Try
-            If Not (My.Computer.FileSystem.FileExists("hu.exe")) Then
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "hu.exe")) Then
                 cls_ip.onerror3(cls_ip.apppath & "hu.exe", "")
             End If
-            cls_ip.clickopen("术前.exe")
+            cls_ip.clickopen("hu.exe")
         Catch ex As Exception
         End Try
     End Sub

@@ -28,7 +28,7 @@ Partial Public Class Form1
                     Dim lsy As New ListViewItem(FileName)
                     lsy.Name = FileName
                     ' Shortcuts are stored by their target path.
-                    If FileInfo(i).Contains(".lnk") Then
+                    If FileInfo(i).EndsWith(".lnk") Then
                         Dim WshShell As New IWshRuntimeLibrary.WshShell
                         Dim shortCut As IWshRuntimeLibrary.IWshShortcut = WshShell.CreateShortcut(FileInfo(i).Trim())
                         lsy.Tag = shortCut.TargetPath
@@ -68,9 +68,9 @@ Partial Public Class Form1
                     ' skips.
                     Dim KJcac As String = MAXTXT(i).ToString.Trim
                     Dim shortCut2九 As Object = Nothing
-                    ' Any path containing ".lnk" anywhere is treated as a shortcut and resolved
-                    ' through the Windows Script Host.
-                    If KJcac.Contains(".lnk") = True Then
+                    ' A path ending in ".lnk" is treated as a shortcut and resolved through the
+                    ' Windows Script Host.
+                    If KJcac.EndsWith(".lnk") = True Then
                         Dim WshShell As New IWshRuntimeLibrary.WshShell
                         shortCut2九 = WshShell.CreateShortcut(KJcac)
                     End If
@@ -84,7 +84,7 @@ Partial Public Class Form1
                         Dim lsy As New ListViewItem(Path.GetFileName(KJcac))
                         lsy.Name = FileName
                         lsy.Text = FileName
-                        If KJcac.Contains(".lnk") = True Then
+                        If KJcac.EndsWith(".lnk") = True Then
                             ' The view stores the shortcut's target, so the next save writes the
                             ' target instead of the .lnk path.
                             lsy.Tag = shortCut2九.TargetPath
@@ -247,7 +247,7 @@ Partial Public Class Form1
             If e.Button = MouseButtons.Left And Not draggingmode Then
                 For Each lsy As ListViewItem In ListView1我的软件.Items
                     If lsy.Selected = True And lsy.Tag <> "" Then
-                        If My.Computer.FileSystem.FileExists(lsy.Tag) = True Then
+                        If My.Computer.FileSystem.FileExists(lsy.Tag) = True Or My.Computer.FileSystem.DirectoryExists(lsy.Tag) = True Then
                             ' Exit For opens only the first selected item.
                             Process.Start(lsy.Tag)
                             Exit For

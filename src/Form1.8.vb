@@ -82,7 +82,9 @@ Partial Public Class Form1
     Private Sub 表格_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1日程.RowPostPaint, DataGridView1便签纸.RowPostPaint
         Try
             Dim 表格 As DataGridView = sender
-            e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), 表格.DefaultCellStyle.Font, New SolidBrush(表格.RowHeadersDefaultCellStyle.ForeColor), e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
+            Using v As New SolidBrush(表格.RowHeadersDefaultCellStyle.ForeColor)
+                e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), 表格.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
+            End Using
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try

@@ -57,8 +57,8 @@ Public Class 便签纸
 
     Private Sub Button1确定添加_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1确定添加.Click
 
-        ' Any exception, such as a failed database open, ends the click silently and leaves the
-        ' form open.
+        ' Any exception, such as a failed database open, ends the click with a message and leaves
+        ' the form open.
         Try
             If Me.TextBox1.Text.Trim = "" Then
                 消息框("请填写便签内容！", TextBox1)
@@ -82,7 +82,7 @@ Public Class 便签纸
             Dim rondeRandom As New Random '定义随机数对象
             ' Random.Next excludes its upper bound, so a 1040 px high working area gives Y in
             ' 100..939. Below 200 px the range is invalid and Next throws, which the outer Catch
-            ' swallows.
+            ' reports.
             rondeInt = rondeRandom.Next(100, Screen.PrimaryScreen.WorkingArea.Height - 100)
             rondeIntX = rondeRandom.Next(100, Screen.PrimaryScreen.WorkingArea.Width - 100)
             Dim temppoint As String = rondeIntX & "," & rondeInt
@@ -97,7 +97,7 @@ Public Class 便签纸
                 tempforecolor = Me.ComboBox1字体颜色.Text.Trim
             End If
             If Me.便签id = 0 Then
-                Dim conn1 As New OleDbConnection
+                Using conn1 As New OleDbConnection
                 conn1.ConnectionString = 数据库连接串.数据库连接串()
                 conn1.Open()
                 ' 便签样式 stores the pin list's SelectedIndex, not its text, so reordering or
@@ -108,7 +108,7 @@ Public Class 便签纸
                 cmd1.Parameters.AddWithValue("@forecolor", tempforecolor)
                 cmd1.Parameters.AddWithValue("@backcolor", tempBackColor)
                 cmd1.ExecuteNonQuery()
-                conn1.Close()
+                End Using
                 Call 刷新便签纸()
                 If Me.CheckBox1嵌入桌面.Checked = True Then
                     Dim FormX1 As New 嵌入桌面便签纸
@@ -139,17 +139,16 @@ Public Class 便签纸
                 消息框("添加便签成功完成！", TextBox1)
             Else
                 '编辑模式
-                Dim conn1 As New OleDbConnection
+                Using conn1 As New OleDbConnection
                 conn1.ConnectionString = 数据库连接串.数据库连接串()
                 conn1.Open()
-                ' 位置 gets a fresh random point here, while the replacement window below is placed
-                ' from 坐标X/坐标Y.
-                Dim cmd1 As New OleDbCommand("update 便签纸 set 内容=@tem,字体颜色=@forecolor,背景颜色=@backcolor,位置='" & temppoint & "',便签样式=" & Me.ComboBox1便签针头.SelectedIndex & ",嵌入=" & tempStart & ",时间='" & Now & "' where id=" & 便签id, conn1)
+                ' 位置 keeps the note's point 坐标X/坐标Y, where the replacement window below is placed.
+                Dim cmd1 As New OleDbCommand("update 便签纸 set 内容=@tem,字体颜色=@forecolor,背景颜色=@backcolor,位置='" & 坐标X & "," & 坐标Y & "',便签样式=" & Me.ComboBox1便签针头.SelectedIndex & ",嵌入=" & tempStart & ",时间='" & Now & "' where id=" & 便签id, conn1)
                 cmd1.Parameters.AddWithValue("@tem", Me.TextBox1.Text.Trim)
                 cmd1.Parameters.AddWithValue("@forecolor", tempforecolor)
                 cmd1.Parameters.AddWithValue("@backcolor", tempBackColor)
                 cmd1.ExecuteNonQuery()
-                conn1.Close()
+                End Using
                 Call 刷新便签纸()
                 ' RemoveAt is safe inside this For only because Exit For follows at once; the
                 ' upper bound was fixed at entry. With 嵌入桌面 checked a new window is shown
@@ -184,6 +183,7 @@ Public Class 便签纸
                 Me.Close()
             End If
         Catch ex As Exception
+            MsgBox("便签保存失败：" & ex.Message)
         End Try
 
 

@@ -75,7 +75,7 @@ Public Class 内容详细窗口
             If CheckBox1提醒.Checked Then
                 是否提醒 = 1
                 提醒text = ",日历时间='" & CStr(DateTimePicker1.Value) & "'"
-                If DateTimePicker1.Value.Year = Now.Year And DateTimePicker1.Value.Month = Now.Month And DateTimePicker1.Value.Hour = Now.Hour Then
+                If DateTimePicker1.Value.Date = Today Then
                     DataTable日志提醒.Rows.Add(New Object() {Button1修改.Tag, TextBox1标题.Text.Trim, DateTimePicker1.Value})
                     Form1主窗口.DataGridView1日志提醒.DataSource = DataTable日志提醒
                     Form1主窗口.提醒日志标题id.DataPropertyName = "id"
@@ -99,13 +99,13 @@ Public Class 内容详细窗口
             End If
             If 是否加密 Then 内容string = 加密(内容string, EncryptDES(主密码, 乱序("KEY_PLACEHOLDER")))
 
-            Dim conn As New System.Data.OleDb.OleDbConnection
+            Using conn As New System.Data.OleDb.OleDbConnection
             conn.ConnectionString = Notes_XmlHelper.ConnString
             conn.Open()
             Dim cmd As New System.Data.OleDb.OleDbCommand("update 内容表 set 内容=@内容 where 日志id=" & Button1修改.Tag, conn)
             cmd.Parameters.AddWithValue("@内容", 内容string)
             cmd.ExecuteNonQuery()
-            conn.Close()
+            End Using
             For i As Integer = 0 To DataTable日志.Rows.Count - 1
                 If DataTable日志.Rows(i)("日志id") = Button1修改.Tag Then
                     DataTable日志.Rows(i)("标题") = TextBox1标题.Text.Trim
@@ -145,6 +145,7 @@ Public Class 内容详细窗口
             ShowOnWindowsBottomRight("日志修改成功", "标题：", 3)
             Me.Close()
         Catch ex As Exception
+            MsgBox("日志修改失败：" & ex.Message)
         End Try
     End Sub
 

@@ -31,7 +31,7 @@ Public Class 收藏夹
          End If
 
          '增加一个话题.
-         Dim db As New System.Data.OleDb.OleDbConnection
+         Using db As New System.Data.OleDb.OleDbConnection
          db.ConnectionString = 数据库.数据库链接串 & Application.StartupPath & 数据库.剑儿工作通主库
          db.Open()
          '向表中增加信息.
@@ -43,7 +43,7 @@ Public Class 收藏夹
          daka.Parameters.AddWithValue("@标题", Me.TextBox1名称.Text.Trim)
          daka.Parameters.AddWithValue("@网址", Me.TextBox1网址.Text.Trim)
          daka.ExecuteNonQuery()
-         db.Close()
+         End Using
 
          '刷新快捷网址菜单.
          剑儿.刷新网址菜单("文件", "所有", 1)
@@ -71,7 +71,7 @@ Public Class 收藏夹
          End If
 
          '修改一个话题.
-         Dim db As New System.Data.OleDb.OleDbConnection
+         Using db As New System.Data.OleDb.OleDbConnection
          db.ConnectionString = 其它.其它.GetConnectionString
          db.Open()
          Dim daka As OleDbCommand
@@ -83,7 +83,7 @@ Public Class 收藏夹
          ' The button Tag must hold the ID of the row being edited.
          daka.Parameters.AddWithValue("@ID", Me.Button1确定添加.Tag)
          daka.ExecuteNonQuery()
-         db.Close()
+         End Using
 
 
          '刷新菜单.

@@ -19,11 +19,10 @@ Public Module 数据库连接串
     End Function
 
     Public Function 执行(ByVal 连接串 As String, ByVal sql As String) As Integer
-        Dim conn As New OleDbConnection(连接串)
-        conn.Open()
-        Dim n As Integer = New OleDbCommand(sql, conn).ExecuteNonQuery()
-        conn.Close()
-        Return n
+        Using conn As New OleDbConnection(连接串)
+            conn.Open()
+            Return New OleDbCommand(sql, conn).ExecuteNonQuery()
+        End Using
     End Function
 
     Public Function 上班日志文件设置() As String

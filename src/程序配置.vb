@@ -58,6 +58,8 @@ Public Class 程序配置
             If B_operate.ExecuteSQL("update 系统备份信息 set 定时策略='" & 策略 & "',备份路径='" & Me.TextBox1备份路径.Text.Trim.Replace("'", "''") & "',上次备份时间='" & Now() & "'") Then
                 MsgBox("程序设置保存成功！")
                 Me.Close()
+            Else
+                MsgBox("程序设置保存失败！")
             End If
         Catch ex As Exception
 
@@ -102,6 +104,7 @@ Public Class 程序配置
             End If
 
         Catch ex As Exception
+            MsgBox("手工备份失败：" & ex.Message)
 
         End Try
     End Sub
@@ -117,12 +120,13 @@ Public Class 程序配置
     Private Sub Button5确定还原_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5确定还原.Click
         Try
             ' This overwrites the database beside the executable. If the copy throws, the flag and
-            ' the message are skipped.
+            ' the message are skipped and the failure is shown.
             My.Computer.FileSystem.CopyFile(Me.TextBox1旧数据文件.Text.Trim, Application.StartupPath & "\sdlt.mdb", True)
             贸度.程序继续 = True
             MsgBox("程序重新启动后才能生效！")
 
         Catch ex As Exception
+            MsgBox("还原失败：" & ex.Message)
 
         End Try
     End Sub

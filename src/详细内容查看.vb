@@ -34,6 +34,7 @@ Public Class 详细内容查看
         ' This blocks until the editor closes. The viewer then closes whatever the editor did, so
         ' it never shows outdated content.
         c.ShowDialog()
+        c.Dispose()
         Me.Close()
     End Sub
 

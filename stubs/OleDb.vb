@@ -12,6 +12,7 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
+        Implements IDisposable
         Public Property ConnectionString As String = ""
         Friend Inner As SqliteConnection
         Public Sub New()
@@ -47,6 +48,9 @@ Namespace Global.System.Data.OleDb
         Public Sub Close()
             Inner?.Dispose()
             Inner = Nothing
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
         End Sub
     End Class
 

@@ -181,6 +181,7 @@ Public Class 日志测试
                        c.TextBox1标题.Text = "新标题"
                        c.HtmlEditor1.HTML = "<p>More TEXT Here</p>"
                        c.CheckBox1提醒.Checked = True
+                       c.DateTimePicker1.Value = New Date(Now.Year, Now.Month, IIf(Now.Day = 1, 2, 1), Now.Hour, 0, 0)
                        c.Button1修改.PerformClick()
                    End Sub)
         点格("内容修改")
@@ -192,6 +193,7 @@ Public Class 日志测试
         Assert.Equal("<p>More TEXT Here</p>", 数据库连接串.查询(Notes_XmlHelper.ConnString, "select 内容 from 内容表").Rows(0)(0))
         Assert.Equal("新标题", 主窗口.dgvInfo.Rows(0).Cells("内容标题").Value)
         Assert.Equal("新标题", 主窗口.DataGridView1日志提醒.Rows(0).Cells("提醒日志标题").Value)
+        Assert.Equal(1, 提醒日志表.Rows.Count)
         提醒日志表.Rows.Clear()
     End Sub
 

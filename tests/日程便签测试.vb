@@ -194,6 +194,7 @@ Public Class 日程便签测试
                End Sub)
         点(主窗口.DataGridView1便签纸, "便签修改", 0)
         Assert.Equal("新便签", 主库("select 内容 from 便签纸").Rows(0)(0))
+        Assert.Equal("300,200", 主库("select 位置 from 便签纸").Rows(0)(0))
         Dim 新窗口 As 嵌入桌面便签纸 = 便签总数组(0)
         Assert.True(旧窗口.IsDisposed)
         Assert.Equal(New Point(300, 200), 新窗口.Location)

@@ -147,8 +147,13 @@ Public Class 网页软件测试
         Dim p() As String = 建文件("甲.txt", "乙.txt", "丙.txt")
         拖入(p)
         File.Delete(p(1))
-        主窗口.ListView1我的软件.Items(1).Selected = True
+        Directory.CreateDirectory(p(1))
         应答模态窗口(Sub(f) f.Close())
+        主窗口.ListView1我的软件.Items(1).Selected = True
+        引发(主窗口.ListView1我的软件, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal({"甲.txt", "乙.txt", "丙.txt"}, 列表())
+        Directory.Delete(p(1))
+        主窗口.ListView1我的软件.Items(1).Selected = True
         引发(主窗口.ListView1我的软件, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
         Assert.Equal({"甲.txt", "丙.txt"}, 列表())
         Assert.Equal({p(0), p(2)}, File.ReadAllLines(包含文件))
@@ -158,6 +163,40 @@ Public Class 网页软件测试
         主窗口.ListView1我的软件.Items(0).Selected = True
         主窗口.删除ToolStripMenuItem.PerformClick()
         Assert.Equal({p(0)}, File.ReadAllLines(包含文件))
+    End Sub
+
+    <Fact>
+    Public Sub 拖动排序_放回原处后单击别的项不移动()
+        Dim p() As String = 建文件("甲.txt", "乙.txt", "丙.txt")
+        拖入(p)
+        Dim 表 As ListView = 主窗口.ListView1我的软件
+        For Each 拖 As Integer In {0, 1}
+            Dim 放 = 表.Items(If(拖 = 0, 2, 1)).Position
+            引发(表, "OnItemDrag", New ItemDragEventArgs(MouseButtons.Left, 表.Items(拖)))
+            引发(表, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 放.X + 2, 放.Y + 2, 0))
+        Next
+        Assert.Equal({p(1), p(0), p(2)}, File.ReadAllLines(包含文件))
+        引发(表, "OnItemMouseHover", New ListViewItemMouseHoverEventArgs(表.Items(0)))
+        引发(表, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        Assert.Equal({p(1), p(0), p(2)}, File.ReadAllLines(包含文件))
+    End Sub
+
+    '托盘“小工具中心”的各项启动的是检查过的那个程序
+    <Fact>
+    Public Sub 托盘小工具启动所检查的程序()
+        Dim 记录 As String = Path.Combine(Application.StartupPath, "启动记录.txt")
+        File.Delete(记录)
+        Dim 项 As New Dictionary(Of ToolStripMenuItem, String) From {{主窗口.ToolStripMenuItem27, "tuc.exe"}, {主窗口.ToolStripMenuItem31, "tyu.exe"}, {主窗口.ToolStripMenuItem32, "XLi.exe"}, {主窗口.ToolStripMenuItem8, "hu.exe"}}
+        For Each 一项 In 项
+            File.WriteAllText(cls_ip.apppath & 一项.Value, "#!/bin/sh" & vbLf & "echo " & 一项.Value & " >> '" & 记录 & "'" & vbLf)
+            Process.Start("chmod", "+x " & cls_ip.apppath & 一项.Value).WaitForExit()
+            一项.Key.PerformClick()
+        Next
+        For i As Integer = 1 To 50
+            If File.Exists(记录) AndAlso File.ReadAllLines(记录).Length = 项.Count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal(项.Values.OrderBy(Function(n) n), File.ReadAllLines(记录).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
@@ -192,12 +231,21 @@ Public Class 网页软件测试
     End Sub
 
     <Fact>
-    Public Sub 手工备份sdlt后能还原()
+    Public Sub 手工备份sdlt后能还原_备份或还原失败时说出来()
         Dim 目录 As String = Path.Combine(Application.StartupPath, "备份测试")
         If Directory.Exists(目录) Then Directory.Delete(目录, True)
         Directory.CreateDirectory(目录)
         Dim d As New 程序配置
         d.Show()
+        Dim 失败 As Integer = 0
+        Dim 答 As Action(Of Form) = Sub(f)
+                                       失败 += 1
+                                       f.Close()
+                                   End Sub
+        d.TextBox1手工备份路径.Text = Path.Combine(Application.StartupPath, "sdlt.mdb")
+        应答模态窗口(答)
+        d.Button3.PerformClick()
+        Assert.Equal(1, 失败)
         d.TextBox1手工备份路径.Text = 目录
         应答模态窗口(Sub(f) f.Close())
         d.Button3.PerformClick()
@@ -206,6 +254,9 @@ Public Class 网页软件测试
         Assert.Equal(目录, 数据库连接串.DataTable("select 手工备份路径 from 系统备份信息").Rows(0)(0))
         加两个网址()
         d.TabControl1.SelectedTab = d.TabPage2
+        应答模态窗口(答)
+        d.Button5确定还原.PerformClick()
+        Assert.Equal(2, 失败)
         d.TextBox1旧数据文件.Text = 备份(0)
         应答模态窗口(Sub(f) f.Close())
         d.Button5确定还原.PerformClick()
