@@ -30,7 +30,7 @@ Partial Public Class Form1
                 气泡.IsBalloon = True
                 气泡.SetToolTip(HtmlEditor1, "你还没有输入内容哦")
                 气泡.Show("内容不能为空", HtmlEditor1, 1000)
-                CType(HtmlEditor1, Control).Focus()
+                HtmlEditor1.Focus()
                 PictureBox1添加内容等待.Visible = False
                 Exit Sub
             End If
@@ -62,27 +62,23 @@ Partial Public Class Form1
                 End If
             End If
 
-            Dim Strb As Boolean = False
-            Dim 分类名 As String = ""
-            Dim cccc As Integer = 0
-            Dim wwww As String = ""
+            Dim 是否加密 As Boolean = False
+            Dim 提醒说明 As String = ""
+            Dim 是否提醒 As Integer = 0
+            Dim 提醒内容 As String = ""
 
             ' Ticking the reminder overrides the first inserted value and builds a sentence from
             ' the picker's date.
             If CheckBox1添加日志提醒.Checked = True Then
-                cccc = 1
-                分类名 = "和家人的约定"
-                wwww = "我在" & DateTimePicker1添加日志提醒日期.Value & "和家人有个约定。"
+                是否提醒 = 1
+                提醒说明 = "和家人的约定"
+                提醒内容 = "我在" & DateTimePicker1添加日志提醒日期.Value & "和家人有个约定。"
             End If
 
 
             ' The entry is marked encrypted only when a password exists. A ticked box with no
             ' password saves plain text.
-            If CheckBox添加日志加密.Checked = True And 日志密码 <> "" Then Strb = True
-            Dim wk As Integer = 0
-            For k = 0 To 50
-                wk = k
-            Next
+            If CheckBox添加日志加密.Checked = True And 日志密码 <> "" Then 是否加密 = True
             PictureBox1添加内容等待.Visible = True
 
             If en Then
@@ -94,35 +90,35 @@ Partial Public Class Form1
                     Timer4注册提示.Interval = 10
                 Else
 
-                    Dim kdlx As Integer
+                    Dim 日志id As Integer
                     ' A positive return is used as the new entry's id, both for the content row
                     ' and for the reminder grid.
-                    kdlx = x("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
-                    If kdlx > 0 Then
+                    日志id = 插入日志("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('" & 提醒说明 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & 是否加密 & ",'" & 是否提醒 & 提醒内容 & "')")
+                    If 日志id > 0 Then
                         ' Only a reminder for today goes into the live reminder grid.
-                        If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Date = Today Then 提醒日志表.Rows.Add(kdlx, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
-                        Dim je As String = HtmlEditor1.HTML
+                        If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Date = Today Then 提醒日志表.Rows.Add(日志id, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
+                        Dim 内容 As String = HtmlEditor1.HTML
                         If CheckBox1添加保存图片.Checked = True Then
                             保存网络图片(HtmlEditor1.HTML)
                             ' The web and local address lists are paired by index, so both must
                             ' hold the same number of items in the same order.
                             For i = 0 To ListBox1网络地址.Items.Count - 1
-                                je = je.Replace(ListBox1网络地址.Items(i).ToString(), ListBox1本地地址.Items(i).ToString())
+                                内容 = 内容.Replace(ListBox1网络地址.Items(i).ToString(), ListBox1本地地址.Items(i).ToString())
                             Next
                         End If
                         ' Encryption must come after the image swap: the URL replacement works on
                         ' plain HTML and would find nothing in ciphertext. 日志密码 goes through 解密字符串
                         ' before it is used as the key.
-                        If Strb Then je = 加密字符串(je, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
-                        Using comm_Log As New OleDbConnection
-                        comm_Log.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
-                        comm_Log.Open()
+                        If 是否加密 Then 内容 = 加密字符串(内容, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
+                        Using conn As New OleDbConnection
+                        conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
+                        conn.Open()
                         ' OLE DB parameters bind by position, so the AddWithValue calls must
                         ' follow the order of the placeholders.
-                        Dim ch189 As New OleDbCommand("insert into 图片日志内容 (id,内容) values(@id,@内容)", comm_Log)
-                        ch189.Parameters.AddWithValue("@id", kdlx)
-                        ch189.Parameters.AddWithValue("@内容", je)
-                        ch189.ExecuteNonQuery()
+                        Dim cmd As New OleDbCommand("insert into 图片日志内容 (id,内容) values(@id,@内容)", conn)
+                        cmd.Parameters.AddWithValue("@id", 日志id)
+                        cmd.Parameters.AddWithValue("@内容", 内容)
+                        cmd.ExecuteNonQuery()
                         End Using
                         ev("更新列表框数据", Nothing, 1)
                         读取日志("")
@@ -137,26 +133,26 @@ Partial Public Class Form1
             Else
                 ' This branch runs when en is off and uses the 日志 tables. The steps are the same
                 ' as the 图片日志 branch.
-                Dim kdlxdf As Integer
-                kdlxdf = x("insert into 日志 (提醒说明,标题,分类,保护,提醒) values('" & 分类名 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & Strb & ",'" & cccc & wwww & "')")
-                If kdlxdf > 0 Then
-                    If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Date = Today Then 提醒日志表.Rows.Add(kdlxdf, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
-                    Dim jsdoo As String = HtmlEditor1.HTML
+                Dim 日志id As Integer
+                日志id = 插入日志("insert into 日志 (提醒说明,标题,分类,保护,提醒) values('" & 提醒说明 & "','" & TextBox1添加_标题.Text.Trim().Replace("'", "''") & "','" & CType(ComboBox1添加分类.SelectedItem, 分类和分类名).分类名().Replace("'", "''") & "' ," & 是否加密 & ",'" & 是否提醒 & 提醒内容 & "')")
+                If 日志id > 0 Then
+                    If CheckBox1添加日志提醒.Checked And DateTimePicker1添加日志提醒日期.Value.Date = Today Then 提醒日志表.Rows.Add(日志id, TextBox1添加_标题.Text.Trim(), DateTimePicker1添加日志提醒日期.Value) : DataGridView1日志提醒.DataSource = 提醒日志表 : 提醒日志标题id.DataPropertyName = "id" : 提醒日志时间.DataPropertyName = "时间" : 提醒日志标题.DataPropertyName = "标题"
+                    Dim 内容 As String = HtmlEditor1.HTML
                     If CheckBox1添加保存图片.Checked = True Then
                         保存网络图片(HtmlEditor1.HTML)
                         For i = 0 To ListBox1网络地址.Items.Count - 1
-                            jsdoo = jsdoo.Replace(ListBox1网络地址.Items(i).ToString(), ListBox1本地地址.Items(i).ToString())
+                            内容 = 内容.Replace(ListBox1网络地址.Items(i).ToString(), ListBox1本地地址.Items(i).ToString())
                         Next
                     End If
-                    If Strb Then jsdoo = 加密字符串(jsdoo, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
-                    Using comm_Log As New OleDbConnection
-                    comm_Log.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
-                    comm_Log.Open()
-                    Dim ch1789 As New OleDbCommand("insert into 日志内容 (id,内容) values(@id,@内容)", comm_Log)
+                    If 是否加密 Then 内容 = 加密字符串(内容, 解密字符串(日志密码, 生成密钥("★分隔符号★")))
+                    Using conn As New OleDbConnection
+                    conn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\log.mdb;"
+                    conn.Open()
+                    Dim cmd As New OleDbCommand("insert into 日志内容 (id,内容) values(@id,@内容)", conn)
 
-                    ch1789.Parameters.AddWithValue("@id", kdlxdf)
-                    ch1789.Parameters.AddWithValue("@内容", jsdoo)
-                    ch1789.ExecuteNonQuery()
+                    cmd.Parameters.AddWithValue("@id", 日志id)
+                    cmd.Parameters.AddWithValue("@内容", 内容)
+                    cmd.ExecuteNonQuery()
                     End Using
 
                     ev("更新列表框数据", Nothing, 1)
@@ -216,8 +212,8 @@ Partial Public Class Form1
             If CheckBox添加日志加密.Checked = True Then
 
                 If 日志密码 = "" Then
-                    Dim ss As New 加密码
-                    ss.ShowDialog()
+                    Dim 密码框 As New 加密码
+                    密码框.ShowDialog()
                 End If
                 ' If the dialog closes without setting a password, the box is unticked. This keeps
                 ' the checkbox state matching whether a key exists.
@@ -233,10 +229,10 @@ Partial Public Class Form1
     Private 锁图 As Image = My.Resources.已锁定, 提醒图 As Image = My.Resources.发邮件, 空图 As Image = New Bitmap(1, 1)
     Private Sub dgvInfo_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dgvInfo.RowPostPaint
         Try
-            Dim v As SolidBrush = New SolidBrush(dgvInfo.RowHeadersDefaultCellStyle.ForeColor)
+            Dim 画笔 As New SolidBrush(dgvInfo.RowHeadersDefaultCellStyle.ForeColor)
             ' Writes a 1-based row number into the row header, offset 20 px right and 4 px down.
-            e.Graphics.DrawString(((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture)), dgvInfo.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
-            v.Dispose()
+            e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), dgvInfo.DefaultCellStyle.Font, 画笔, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
+            画笔.Dispose()
 
             ' The marks are fixed images (each My.Resources call gives a new Bitmap, and setting a
             ' cell to a new value repaints the row, which painted again for ever). An image cell

@@ -184,24 +184,12 @@ Public Module 公共模块
         Return 生成密钥(文本)
     End Function
 
-    Public Function 乱序(ByVal 文本 As String) As String
-        Return 生成密钥(文本)
-    End Function
-
     Public Function 加密字符串(ByVal 文本 As String, ByVal 密钥 As String) As String
         Dim aes As New RijndaelManaged
         aes.Key = SHA256.Create().ComputeHash(Encoding.UTF8.GetBytes(密钥))
         Dim 明文() As Byte = Encoding.UTF8.GetBytes(文本)
         Dim 密文() As Byte = aes.CreateEncryptor().TransformFinalBlock(明文, 0, 明文.Length)
         Return Convert.ToBase64String(aes.IV.Concat(密文).ToArray())
-    End Function
-
-    Public Function 加密(ByVal 文本 As String, ByVal 密钥 As String) As String
-        Return 加密字符串(文本, 密钥)
-    End Function
-
-    Public Function EncryptDES(ByVal 文本 As String, ByVal 密钥 As String) As String
-        Return 加密字符串(文本, 密钥)
     End Function
 
     '程序隐藏的字符串保持隐藏：这里不解码
@@ -216,7 +204,7 @@ Public Module 公共模块
 
 #Region "日志"
     '在日志库执行插入，返回新行的 日志id（没有插入时为 0）
-    Public Function x(ByVal sql As String) As Integer
+    Public Function 插入日志(ByVal sql As String) As Integer
         Dim conn As New OleDbConnection(Notes_XmlHelper.ConnString)
         conn.Open()
         Dim 原最大 As Integer = CInt(New OleDbCommand("select ifnull(max(日志id),0) from 日志", conn).ExecuteScalar())

@@ -70,7 +70,6 @@ Public Class 内容详细窗口
 
             Dim 提醒text = ""
             Dim 是否提醒 As Integer = 0
-            Dim 日历时间text = ""
 
             If CheckBox1提醒.Checked Then
                 是否提醒 = 1
@@ -97,7 +96,7 @@ Public Class 内容详细窗口
                     内容string = 内容string.Replace(Form1主窗口.ListBox1网络地址.Items(i).ToString, Form1主窗口.ListBox1本地地址.Items(i).ToString) ' 保存的时候显示本地地址
                 Next
             End If
-            If 是否加密 Then 内容string = 加密(内容string, EncryptDES(主密码, 乱序("KEY_PLACEHOLDER")))
+            If 是否加密 Then 内容string = 加密字符串(内容string, 加密字符串(主密码, 生成密钥("KEY_PLACEHOLDER")))
 
             Using conn As New System.Data.OleDb.OleDbConnection
             conn.ConnectionString = Notes_XmlHelper.ConnString

@@ -2,15 +2,15 @@ Public Class 基础测试
     Inherits 测试环境
 
     <Fact>
-    Public Sub 插入的日志经x得到编号并能读回()
-        Dim id As Integer = x("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('','第一篇','工作',False,'0')")
-        Dim id2 As Integer = x("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('','第二篇','生活',True,'1')")
+    Public Sub 插入日志得到新编号并能读回()
+        Dim id As Integer = 插入日志("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('','第一篇','工作',False,'0')")
+        Dim id2 As Integer = 插入日志("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('','第二篇','生活',True,'1')")
         Assert.Equal(id + 1, id2)
         主窗口.读取日志("")
         Assert.Equal(2, 日志总数)
         Assert.Equal("第二篇", 主窗口.dgvInfo.Rows(0).Cells("内容标题").Value)
         Assert.Equal(True, DataTable日志.Rows(0)("保护"))
-        Assert.Equal(0, x("insert into 图片日志 (标题) select 标题 from 日志 where 0"))
+        Assert.Equal(0, 插入日志("insert into 图片日志 (标题) select 标题 from 日志 where 0"))
     End Sub
 
     <Fact>

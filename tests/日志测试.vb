@@ -12,7 +12,7 @@ Public Class 日志测试
 
     '照添加的 SQL 写一篇日志和它的内容
     Private Shared Function 写日志(ByVal 标题 As String, ByVal 分类 As String, ByVal 保护 As Boolean, ByVal 提醒 As String, ByVal 内容 As String) As Integer
-        Dim id As Integer = x("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('','" & 标题 & "','" & 分类 & "' ," & 保护 & ",'" & 提醒 & "')")
+        Dim id As Integer = 插入日志("insert into 图片日志 (提醒说明,标题,分类,保护,提醒) values('','" & 标题 & "','" & 分类 & "' ," & 保护 & ",'" & 提醒 & "')")
         Notes_XmlHelper.UpdateRow("insert into 图片日志内容 (id,内容) values(" & id & ",'" & 内容 & "')")
         Return id
     End Function
