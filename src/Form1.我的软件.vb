@@ -12,42 +12,40 @@ Partial Public Class Form1
 
         Try
             If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-                Dim obj As Object = Nothing
-                obj = e.Data.GetData(DataFormats.FileDrop)
-                Dim FileInfo As String() = obj
+                Dim 文件 As String() = e.Data.GetData(DataFormats.FileDrop)
                 Dim i As Integer
-                For i = 0 To FileInfo.Length - 1
+                For i = 0 To 文件.Length - 1
                     Dim FileName As String = ""
-                    If Path.GetExtension(FileInfo(i)) <> "" Then
+                    If Path.GetExtension(文件(i)) <> "" Then
                         ' Removes the extension text from the name, e.g. "report.doc" becomes
                         ' "report".
-                        FileName = Path.GetFileName(FileInfo(i)).Replace(Path.GetExtension(FileInfo(i)), "")
+                        FileName = Path.GetFileName(文件(i)).Replace(Path.GetExtension(文件(i)), "")
                     Else
-                        FileName = Path.GetFileName(FileInfo(i))
+                        FileName = Path.GetFileName(文件(i))
                     End If
-                    Dim lsy As New ListViewItem(FileName)
-                    lsy.Name = FileName
+                    Dim 项 As New ListViewItem(FileName)
+                    项.Name = FileName
                     ' Shortcuts are stored by their target path.
-                    If FileInfo(i).EndsWith(".lnk") Then
+                    If 文件(i).EndsWith(".lnk") Then
                         Dim WshShell As New IWshRuntimeLibrary.WshShell
-                        Dim shortCut As IWshRuntimeLibrary.IWshShortcut = WshShell.CreateShortcut(FileInfo(i).Trim())
-                        lsy.Tag = shortCut.TargetPath
+                        Dim shortCut As IWshRuntimeLibrary.IWshShortcut = WshShell.CreateShortcut(文件(i).Trim())
+                        项.Tag = shortCut.TargetPath
                     Else
-                        lsy.Tag = FileInfo(i)
+                        项.Tag = 文件(i)
                     End If
 
                     ImageList2我的软件小.ImageSize = New System.Drawing.Size(16, 16)
                     ImageList2我的软件小.ColorDepth = ColorDepth.Depth32Bit
-                    ImageList2我的软件小.Images.Add(FileAttributes.getIcon(FileInfo(i)).ToBitmap)
+                    ImageList2我的软件小.Images.Add(FileAttributes.getIcon(文件(i)).ToBitmap)
                     ImageList2我的软件大.ImageSize = New System.Drawing.Size(32, 32)
                     ImageList2我的软件大.ColorDepth = ColorDepth.Depth32Bit
-                    ImageList2我的软件大.Images.Add(FileAttributes.getIcon(FileInfo(i)).ToBitmap)
+                    ImageList2我的软件大.Images.Add(FileAttributes.getIcon(文件(i)).ToBitmap)
                     ' Both image lists get one image per item in the same order, so the last index
                     ' fits both the large and the small view.
-                    lsy.ImageKey = ImageList2我的软件大.Images.Count - 1
-                    lsy.ImageIndex = ImageList2我的软件小.Images.Count - 1
+                    项.ImageKey = ImageList2我的软件大.Images.Count - 1
+                    项.ImageIndex = ImageList2我的软件小.Images.Count - 1
 
-                    ListView1我的软件.Items.Add(lsy)
+                    ListView1我的软件.Items.Add(项)
                 Next
             End If
             进行排序()
@@ -59,51 +57,51 @@ Partial Public Class Form1
         Try
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\包含文件.txt") = True Then
                 Dim TXTINFO As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\包含文件.txt")
-                Dim MAXTXT() As String = TXTINFO.Split(vbLf)
+                Dim 行们() As String = TXTINFO.Split(vbLf)
                 我的软件ToolStripMenuItem.DropDownItems.Clear()
                 Dim i As Integer
-                For i = 0 To MAXTXT.Length - 1
+                For i = 0 To 行们.Length - 1
                     ' Trim also strips stray line-break characters left around each entry by the
                     ' split, and turns the trailing empty entry into "", which the check below
                     ' skips.
-                    Dim KJcac As String = MAXTXT(i).ToString.Trim
-                    Dim shortCut2九 As Object = Nothing
+                    Dim 路径 As String = 行们(i).ToString.Trim
+                    Dim shortCut As Object = Nothing
                     ' A path ending in ".lnk" is treated as a shortcut and resolved through the
                     ' Windows Script Host.
-                    If KJcac.EndsWith(".lnk") = True Then
+                    If 路径.EndsWith(".lnk") = True Then
                         Dim WshShell As New IWshRuntimeLibrary.WshShell
-                        shortCut2九 = WshShell.CreateShortcut(KJcac)
+                        shortCut = WshShell.CreateShortcut(路径)
                     End If
-                    If KJcac <> "" Then
+                    If 路径 <> "" Then
                         Dim FileName As String = ""
-                        If Path.GetExtension(KJcac) <> "" Then
-                            FileName = Path.GetFileName(KJcac).Replace(Path.GetExtension(KJcac), "")
+                        If Path.GetExtension(路径) <> "" Then
+                            FileName = Path.GetFileName(路径).Replace(Path.GetExtension(路径), "")
                         Else
-                            FileName = Path.GetFileName(KJcac)
+                            FileName = Path.GetFileName(路径)
                         End If
-                        Dim lsy As New ListViewItem(Path.GetFileName(KJcac))
-                        lsy.Name = FileName
-                        lsy.Text = FileName
-                        If KJcac.EndsWith(".lnk") = True Then
+                        Dim 项 As New ListViewItem(Path.GetFileName(路径))
+                        项.Name = FileName
+                        项.Text = FileName
+                        If 路径.EndsWith(".lnk") = True Then
                             ' The view stores the shortcut's target, so the next save writes the
                             ' target instead of the .lnk path.
-                            lsy.Tag = shortCut2九.TargetPath
+                            项.Tag = shortCut.TargetPath
                         Else
-                            lsy.Tag = KJcac
+                            项.Tag = 路径
                         End If
-                        lsy.ToolTipText = FileName
+                        项.ToolTipText = FileName
                         ImageList2我的软件小.ImageSize = New System.Drawing.Size(16, 16)
                         ImageList2我的软件小.ColorDepth = ColorDepth.Depth32Bit
-                        ImageList2我的软件小.Images.Add(FileAttributes.getIcon(KJcac).ToBitmap)
+                        ImageList2我的软件小.Images.Add(FileAttributes.getIcon(路径).ToBitmap)
                         ImageList2我的软件大.ImageSize = New System.Drawing.Size(32, 32)
                         ImageList2我的软件大.ColorDepth = ColorDepth.Depth32Bit
-                        ImageList2我的软件大.Images.Add(FileAttributes.getIcon(KJcac).ToBitmap)
-                        lsy.ImageKey = ImageList2我的软件大.Images.Count - 1
-                        lsy.ImageIndex = ImageList2我的软件小.Images.Count - 1
-                        ListView1我的软件.Items.Insert(i, lsy)
+                        ImageList2我的软件大.Images.Add(FileAttributes.getIcon(路径).ToBitmap)
+                        项.ImageKey = ImageList2我的软件大.Images.Count - 1
+                        项.ImageIndex = ImageList2我的软件小.Images.Count - 1
+                        ListView1我的软件.Items.Insert(i, 项)
                         Dim tsmi = New ToolStripMenuItem
-                        tsmi.Tag = KJcac
-                        tsmi.Text = Path.GetFileName(KJcac)
+                        tsmi.Tag = 路径
+                        tsmi.Text = Path.GetFileName(路径)
                         AddHandler tsmi.Click, AddressOf MiClicked
                         我的软件ToolStripMenuItem.DropDownItems.Add(tsmi)
                         我的软件ToolStripMenuItem.DropDownItems.Add("-")
@@ -148,27 +146,27 @@ Partial Public Class Form1
             ' again equals its position in both lists.
             ImageList2我的软件大.Images.Clear()
             ImageList2我的软件小.Images.Clear()
-            Dim TXTINFO2 As String
+            Dim 路径 As String
             Dim j As Integer
             For j = 0 To ListBox1我的软件排序.Items.Count - 1
-                TXTINFO2 = ListBox1我的软件排序.Items.Item(j).ToString
+                路径 = ListBox1我的软件排序.Items.Item(j).ToString
                 ' Rebuilt items show the file name with its extension, so "C:\Tools\app.exe"
                 ' becomes "app.exe".
-                Dim lsy As New ListViewItem(Path.GetFileName(TXTINFO2))
-                lsy.Name = Path.GetFileName(TXTINFO2)
-                lsy.Tag = TXTINFO2
+                Dim 项 As New ListViewItem(Path.GetFileName(路径))
+                项.Name = Path.GetFileName(路径)
+                项.Tag = 路径
                 ImageList2我的软件小.ImageSize = New System.Drawing.Size(16, 16)
                 ImageList2我的软件小.ColorDepth = ColorDepth.Depth32Bit
-                ImageList2我的软件小.Images.Add(FileAttributes.getIcon(TXTINFO2).ToBitmap)
+                ImageList2我的软件小.Images.Add(FileAttributes.getIcon(路径).ToBitmap)
                 ImageList2我的软件大.ImageSize = New System.Drawing.Size(32, 32)
                 ImageList2我的软件大.ColorDepth = ColorDepth.Depth32Bit
-                ImageList2我的软件大.Images.Add(FileAttributes.getIcon(TXTINFO2).ToBitmap)
-                lsy.ImageKey = ImageList2我的软件大.Images.Count - 1
-                lsy.ImageIndex = ImageList2我的软件小.Images.Count - 1
-                ListView1我的软件.Items.Insert(j, lsy)
+                ImageList2我的软件大.Images.Add(FileAttributes.getIcon(路径).ToBitmap)
+                项.ImageKey = ImageList2我的软件大.Images.Count - 1
+                项.ImageIndex = ImageList2我的软件小.Images.Count - 1
+                ListView1我的软件.Items.Insert(j, 项)
                 Dim tsmi = New ToolStripMenuItem
-                tsmi.Tag = TXTINFO2
-                tsmi.Text = Path.GetFileName(TXTINFO2)
+                tsmi.Tag = 路径
+                tsmi.Text = Path.GetFileName(路径)
                 AddHandler tsmi.Click, AddressOf MiClicked
                 我的软件ToolStripMenuItem.DropDownItems.Add(tsmi)
                 我的软件ToolStripMenuItem.DropDownItems.Add("-")
@@ -182,11 +180,8 @@ Partial Public Class Form1
     End Sub
     Private Sub ListView1我的软件_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView1我的软件.DragEnter
         Try
-            Try
-                ' Without an effect other than None, DragDrop never fires for dropped files.
-                e.Effect = DragDropEffects.Move
-            Catch ex As Exception
-            End Try
+            ' Without an effect other than None, DragDrop never fires for dropped files.
+            e.Effect = DragDropEffects.Move
         Catch ex As Exception
         End Try
     End Sub
@@ -245,15 +240,15 @@ Partial Public Class Form1
     Private Sub ListView1我的软件_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1我的软件.MouseClick
         Try
             If e.Button = MouseButtons.Left And Not draggingmode Then
-                For Each lsy As ListViewItem In ListView1我的软件.Items
-                    If lsy.Selected = True And lsy.Tag <> "" Then
-                        If My.Computer.FileSystem.FileExists(lsy.Tag) = True Or My.Computer.FileSystem.DirectoryExists(lsy.Tag) = True Then
+                For Each 项 As ListViewItem In ListView1我的软件.Items
+                    If 项.Selected = True And 项.Tag <> "" Then
+                        If My.Computer.FileSystem.FileExists(项.Tag) = True Or My.Computer.FileSystem.DirectoryExists(项.Tag) = True Then
                             ' Exit For opens only the first selected item.
-                            Process.Start(lsy.Tag)
+                            Process.Start(项.Tag)
                             Exit For
                         Else
                             MsgBox("源文件已被移走或删除，请重新选择该文件！")
-                            ListView1我的软件.Items.RemoveAt(lsy.Index)
+                            ListView1我的软件.Items.RemoveAt(项.Index)
                             进行排序()
                             Exit For
                         End If
@@ -269,11 +264,11 @@ Partial Public Class Form1
     End Sub
 
     '菜单“打开程序”
-    Private Sub 打开选中ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开ToolStripMenuItem.Click
+    Private Sub 打开ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开ToolStripMenuItem.Click
         Try
-            For Each lsy As ListViewItem In ListView1我的软件.Items
-                If lsy.Selected = True And lsy.Tag <> "" Then
-                    Process.Start(lsy.Tag)
+            For Each 项 As ListViewItem In ListView1我的软件.Items
+                If 项.Selected = True And 项.Tag <> "" Then
+                    Process.Start(项.Tag)
                 End If
             Next
         Catch ex As Exception
@@ -309,9 +304,9 @@ Partial Public Class Form1
 
     Private Sub 删除ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 删除ToolStripMenuItem.Click
         Try
-            For Each lsy As ListViewItem In ListView1我的软件.Items
-                If lsy.Selected = True And lsy.Tag <> "" Then
-                    ListView1我的软件.Items.RemoveAt(lsy.Index)
+            For Each 项 As ListViewItem In ListView1我的软件.Items
+                If 项.Selected = True And 项.Tag <> "" Then
+                    ListView1我的软件.Items.RemoveAt(项.Index)
                 End If
             Next
             进行排序()
@@ -322,11 +317,11 @@ Partial Public Class Form1
 
     Private Sub 移到最前ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 移到最前ToolStripMenuItem.Click
         Try
-            For Each lsy As ListViewItem In ListView1我的软件.Items
+            For Each 项 As ListViewItem In ListView1我的软件.Items
 
-                If lsy.Selected = True And lsy.Tag <> "" Then
-                    ListView1我的软件.Items.RemoveAt(lsy.Index)
-                    ListView1我的软件.Items.Insert(0, lsy)
+                If 项.Selected = True And 项.Tag <> "" Then
+                    ListView1我的软件.Items.RemoveAt(项.Index)
+                    ListView1我的软件.Items.Insert(0, 项)
                 End If
             Next
             进行排序()
@@ -338,12 +333,12 @@ Partial Public Class Form1
 
     Private Sub 移到最后ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 移到最后ToolStripMenuItem.Click
         Try
-            For Each lsy As ListViewItem In ListView1我的软件.Items
+            For Each 项 As ListViewItem In ListView1我的软件.Items
 
-                If lsy.Selected = True And lsy.Tag <> "" Then
-                    ListView1我的软件.Items.RemoveAt(lsy.Index)
+                If 项.Selected = True And 项.Tag <> "" Then
+                    ListView1我的软件.Items.RemoveAt(项.Index)
                     ' Inserting at Count appends to the end.
-                    ListView1我的软件.Items.Insert(ListView1我的软件.Items.Count, lsy)
+                    ListView1我的软件.Items.Insert(ListView1我的软件.Items.Count, 项)
                 End If
             Next
             进行排序()
@@ -353,14 +348,14 @@ Partial Public Class Form1
     End Sub
 
     '菜单“打开文件位置”
-    Private Sub 打开ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开选中ToolStripMenuItem.Click
+    Private Sub 打开选中ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开选中ToolStripMenuItem.Click
         Try
-            For Each lsy As ListViewItem In ListView1我的软件.Items
+            For Each 项 As ListViewItem In ListView1我的软件.Items
 
-                If lsy.Selected = True And lsy.Tag <> "" Then
+                If 项.Selected = True And 项.Tag <> "" Then
                     ' Stripping the file name leaves the folder, e.g. "C:\Tools\app.exe" becomes
                     ' "C:\Tools\", which Process.Start opens as a folder.
-                    Process.Start(lsy.Tag.ToString.Replace(Path.GetFileName(lsy.Tag), ""))
+                    Process.Start(项.Tag.ToString.Replace(Path.GetFileName(项.Tag), ""))
                 End If
             Next
         Catch ex As Exception
