@@ -8,42 +8,40 @@ Partial Public Class Form1
 
     Private Sub WebBrowser2网址收藏夹_NewWindow(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles WebBrowser2网址收藏夹.NewWindow
         Try
-            Dim aTag As String = ""
-            aTag = WebBrowser2网址收藏夹.StatusText.ToString
+            Dim aTag As String = WebBrowser2网址收藏夹.StatusText
             aTag = Mid(aTag, 7, aTag.Length)
             aTag = aTag.Replace("*", "")
             If aTag.Contains("http://myurl/dralerix/") Then
                 Dim p As Process = New Process()
-                p.StartInfo.FileName = cls_ip.getzgh
-                Dim goudan As String = aTag.Replace("http://myurl/dralerix/", "")
-                p.StartInfo.Arguments = goudan
+                p.StartInfo.FileName = cls_ip.exepath
+                p.StartInfo.Arguments = aTag.Replace("http://myurl/dralerix/", "")
                 p.Start()
                 e.Cancel = True
             End If
             If aTag.Contains("http://myurl/添加到网址收藏夹") Then
                 '打开管理窗体
-                Dim da As New 收藏夹
-                da.Button1确定添加.Text = "增加"
-                da.ShowDialog()
+                Dim 收藏夹窗口 As New 收藏夹
+                收藏夹窗口.Button1确定添加.Text = "增加"
+                收藏夹窗口.ShowDialog()
                 e.Cancel = True
             End If
             If aTag.Contains("http://myurl/删除网址") Then
                 If MsgBox("确定要删除此链接", MsgBoxStyle.YesNo, "剑儿工作通提示您") = MsgBoxResult.Yes Then
                     cls_SQL.dr_sql("delete from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/删除网址/", "").Replace("'", "''") & "'")
-                    cls_ip.fsdfgsdffe()
+                    剑儿.刷新网址菜单("文件", "所有", 1)
                     e.Cancel = True
                 End If
             End If
             If aTag.Contains("http://myurl/更新网址") Then
-                Dim drlx As DataTable = cls_SQL.cx_sql("select * from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/更新网址/", "").Replace("'", "''") & "'")
-                Dim da As New 收藏夹
-                da.Button1确定添加.Tag = aTag.Replace("http://myurl/更新网址/", "")
-                da.Text = "更新剑儿：" & drlx.Rows(0).Item("renvonex").ToString
-                da.Button1确定添加.Text = "修改"
-                da.TextBox1名称.Text = drlx.Rows(0).Item("名称").ToString
-                da.TextBox1网址.Text = drlx.Rows(0).Item("网址").ToString
-                da.TextBox1排序.Text = drlx.Rows(0).Item("排序").ToString
-                da.ShowDialog()
+                Dim dt As DataTable = cls_SQL.cx_sql("select * from 网址收藏夹 where renvonex='" & aTag.Replace("http://myurl/更新网址/", "").Replace("'", "''") & "'")
+                Dim 收藏夹窗口 As New 收藏夹
+                收藏夹窗口.Button1确定添加.Tag = aTag.Replace("http://myurl/更新网址/", "")
+                收藏夹窗口.Text = "更新剑儿：" & dt.Rows(0).Item("renvonex").ToString
+                收藏夹窗口.Button1确定添加.Text = "修改"
+                收藏夹窗口.TextBox1名称.Text = dt.Rows(0).Item("名称").ToString
+                收藏夹窗口.TextBox1网址.Text = dt.Rows(0).Item("网址").ToString
+                收藏夹窗口.TextBox1排序.Text = dt.Rows(0).Item("排序").ToString
+                收藏夹窗口.ShowDialog()
                 e.Cancel = True
             End If
 
@@ -206,13 +204,10 @@ Partial Public Class Form1
 
     Private Sub 简易收集器ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 简易收集器ToolStripMenuItem1.Click
         Try
-            Try
-                If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "枚.exe")) Then
-                    cls_ip.onerror3(cls_ip.apppath & "枚.exe", "")
-                End If
-                cls_ip.clickopen("枚.exe")
-            Catch ex As Exception
-            End Try
+            If Not (My.Computer.FileSystem.FileExists(cls_ip.apppath & "枚.exe")) Then
+                cls_ip.onerror3(cls_ip.apppath & "枚.exe", "")
+            End If
+            cls_ip.clickopen("枚.exe")
         Catch ex As Exception
         End Try
     End Sub

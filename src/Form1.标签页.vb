@@ -38,8 +38,8 @@ Partial Public Class Form1
     '数据备份（托盘）
     Private Sub 数据备份ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles 数据备份ToolStripMenuItem.Click
         Try
-            Dim da As New 程序配置
-            da.ShowDialog()
+            Dim 配置窗口 As New 程序配置
+            配置窗口.ShowDialog()
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try
@@ -249,8 +249,7 @@ Partial Public Class Form1
             ' Encoding.Default here is the system ANSI code page, so the file must be saved in
             ' that encoding to display correctly. If the file is missing, ReadAllText throws and
             ' the catch block ignores it.
-            Dim str As String = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\iee_press.htm", System.Text.Encoding.Default)
-            WebBrowser2网址收藏夹.DocumentText = str
+            WebBrowser2网址收藏夹.DocumentText = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "\iee_press.htm", System.Text.Encoding.Default)
         Catch ex As Exception
         End Try
     End Sub

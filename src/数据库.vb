@@ -104,7 +104,7 @@ Public Module cls_ip
         End Get
     End Property
 
-    Public ReadOnly Property getzgh() As String
+    Public ReadOnly Property exepath() As String
         Get
             Return Application.ExecutablePath
         End Get
@@ -116,10 +116,6 @@ Public Module cls_ip
 
     Public Sub onerror3(ByVal 路径 As String, ByVal 文本 As String)
         FormStyle.Information(InformationHeader & "找不到文件：" & 路径 & vbCrLf & 文本, "反馈信息")
-    End Sub
-
-    Public Sub fsdfgsdffe()
-        剑儿.刷新网址菜单("文件", "所有", 1)
     End Sub
 End Module
 
