@@ -7,8 +7,8 @@ Partial Public Class Form1
 
     Private Sub Button添加日程_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button添加日程.Click
         Try
-            Dim ff As New 日程
-            ff.ShowDialog()
+            Dim 日程窗口 As New 日程
+            日程窗口.ShowDialog()
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try
@@ -22,10 +22,10 @@ Partial Public Class Form1
             Dim sql As String = "update 日程 set 完成=1 where id=?"
             Select Case DataGridView1日程.Columns(e.ColumnIndex).Name
                 Case "日程修改"
-                    Dim ff As New 日程
-                    ff.状态 = "修改"
-                    ff.日程id = id
-                    ff.ShowDialog()
+                    Dim 日程窗口 As New 日程
+                    日程窗口.状态 = "修改"
+                    日程窗口.日程id = id
+                    日程窗口.ShowDialog()
                     Exit Sub
                 Case "日程删除"
                     If MsgBox("确定删除这条日程吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "删除日程") <> MsgBoxResult.Yes Then Exit Sub
@@ -67,10 +67,10 @@ Partial Public Class Form1
                 Dim 格式 As String = Interaction.Switch(r("提醒") = "一次", "yyyyMMddHHmm", r("提醒") = "每日", "HHmm", r("提醒") = "每周", "dddHHmm", r("提醒") = "每月", "ddHHmm")
                 If 格式 = "" OrElse 本分钟已提醒.Contains(r("id")) OrElse CDate(r("开始时间")).ToString(格式) <> Now.ToString(格式) Then Continue For
                 本分钟已提醒.Add(r("id"))
-                Dim ff As New 日程提醒
-                ff.Label1提醒内容.Text = r("标题")
-                ff.Label1提醒内容.Tag = r("id")
-                ff.Show()
+                Dim 提醒窗口 As New 日程提醒
+                提醒窗口.Label1提醒内容.Text = r("标题")
+                提醒窗口.Label1提醒内容.Tag = r("id")
+                提醒窗口.Show()
                 提醒声音()
             Next
         Catch ex As Exception
@@ -82,8 +82,8 @@ Partial Public Class Form1
     Private Sub 表格_RowPostPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1日程.RowPostPaint, DataGridView1便签纸.RowPostPaint
         Try
             Dim 表格 As DataGridView = sender
-            Using v As New SolidBrush(表格.RowHeadersDefaultCellStyle.ForeColor)
-                e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), 表格.DefaultCellStyle.Font, v, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
+            Using 画笔 As New SolidBrush(表格.RowHeadersDefaultCellStyle.ForeColor)
+                e.Graphics.DrawString((e.RowIndex + 1).ToString(System.Globalization.CultureInfo.CurrentUICulture), 表格.DefaultCellStyle.Font, 画笔, e.RowBounds.Location.X + 20, e.RowBounds.Location.Y + 4)
             End Using
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
@@ -112,8 +112,8 @@ Partial Public Class Form1
 
     Private Sub Button1添加便签纸_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1添加便签纸.Click, 添加便签ToolStripMenuItem.Click
         Try
-            Dim ff As New 便签纸
-            ff.ShowDialog()
+            Dim 便签窗口 As New 便签纸
+            便签窗口.ShowDialog()
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try
@@ -128,16 +128,16 @@ Partial Public Class Form1
             Dim sql As String = "update 便签纸 set 嵌入=0 where id=?"
             Select Case DataGridView1便签纸.Columns(e.ColumnIndex).Name
                 Case "便签修改"
-                    Dim ff As New 便签纸
+                    Dim 便签窗口 As New 便签纸
                     Dim 坐标() As String = 行.Cells("便签纸坐标").Value.ToString.Split(",")
-                    ff.便签id = id
-                    ff.坐标X = CInt(坐标(0))
-                    ff.坐标Y = CInt(坐标(1))
-                    ff.TextBox1.Text = 行.Cells("便签纸内容").Value.ToString
-                    ff.ComboBox1背景颜色选择.Text = 行.Cells("便签纸背景").Value.ToString
-                    ff.ComboBox1字体颜色.Text = 行.Cells("字体颜色值").Value.ToString
-                    ff.ComboBox1便签针头.SelectedIndex = CInt(行.Cells("便签针头").Value)
-                    ff.ShowDialog()
+                    便签窗口.便签id = id
+                    便签窗口.坐标X = CInt(坐标(0))
+                    便签窗口.坐标Y = CInt(坐标(1))
+                    便签窗口.TextBox1.Text = 行.Cells("便签纸内容").Value.ToString
+                    便签窗口.ComboBox1背景颜色选择.Text = 行.Cells("便签纸背景").Value.ToString
+                    便签窗口.ComboBox1字体颜色.Text = 行.Cells("字体颜色值").Value.ToString
+                    便签窗口.ComboBox1便签针头.SelectedIndex = CInt(行.Cells("便签针头").Value)
+                    便签窗口.ShowDialog()
                     Exit Sub
                 Case "便签纸删除"
                     If MsgBox("确定删除这张便签吗？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "删除便签") <> MsgBoxResult.Yes Then Exit Sub

@@ -74,20 +74,20 @@ Partial Public Class Form1
             Timer3.Enabled = True
             '嵌入桌面的便签纸显示在桌面上
             For Each r As DataRow In 数据库连接串.DataTable("select * from 便签纸 where 嵌入=1").Rows
-                Dim FormX1 As New 嵌入桌面便签纸
+                Dim 桌面便签 As New 嵌入桌面便签纸
                 Dim 位置() As String = (r("位置").ToString & ",").Split(",")
-                FormX1.便签id = r("id")
-                FormX1.背景1 = r("背景颜色").ToString
-                FormX1.字体1 = r("字体颜色").ToString
-                FormX1.背景 = 十六进制颜色.HexToRGB(FormX1.背景1)
-                FormX1.字体 = 十六进制颜色.HexToRGB(FormX1.字体1)
-                FormX1.Label1时间.Text = r("时间").ToString
-                FormX1.内容 = r("内容").ToString
-                FormX1.针头 = r("便签样式")
-                FormX1.位置X = Val(位置(0))
-                FormX1.位置Y = Val(位置(1))
-                便签总数组.Add(FormX1)
-                FormX1.Show()
+                桌面便签.便签id = r("id")
+                桌面便签.背景1 = r("背景颜色").ToString
+                桌面便签.字体1 = r("字体颜色").ToString
+                桌面便签.背景 = 十六进制颜色.HexToRGB(桌面便签.背景1)
+                桌面便签.字体 = 十六进制颜色.HexToRGB(桌面便签.字体1)
+                桌面便签.Label1时间.Text = r("时间").ToString
+                桌面便签.内容 = r("内容").ToString
+                桌面便签.针头 = r("便签样式")
+                桌面便签.位置X = Val(位置(0))
+                桌面便签.位置Y = Val(位置(1))
+                便签总数组.Add(桌面便签)
+                桌面便签.Show()
             Next
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
@@ -160,8 +160,8 @@ Partial Public Class Form1
     Private Sub 程序注册ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 程序注册ToolStripMenuItem.Click, ToolStripStatusLabel2注册程序.Click, Timer4注册提示.Tick
         Try
             Timer4注册提示.Enabled = False
-            Dim ss As New 程序注册
-            ss.ShowDialog()
+            Dim 注册窗口 As New 程序注册
+            注册窗口.ShowDialog()
         Catch ex As Exception
             写入错误日志(ex.Message + "发生错误" + ex.StackTrace + "工作正常继续")
         End Try

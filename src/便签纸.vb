@@ -65,27 +65,22 @@ Public Class 便签纸
                 Exit Sub
             End If
             '构建默认临时单位
-            Dim rondeInt As Integer
-            Dim rondeIntX As Integer
+            Dim 随机Y As Integer
+            Dim 随机X As Integer
             Dim tempBackColor As String = 十六进制颜色.RGBToHex(原始背景色.R, 原始背景色.G, 原始背景色.B) '背景颜色
             Dim tempforecolor As String = ""
-            Dim tempContent As String = ""
-            tempContent = Me.TextBox1.Text.Trim
+            Dim tempContent As String = Me.TextBox1.Text.Trim
             Dim tempStart As Integer = 0
-            Dim tempStartstr As String = ""
-            Dim tempStartstr1 As String = "半透明"
             If Me.CheckBox1嵌入桌面.Checked = True Then
                 tempStart = 1
-                tempStartstr = "Softdesktop表示开机启动进入桌面"
-                tempStartstr1 = "半透明"
             End If
-            Dim rondeRandom As New Random '定义随机数对象
+            Dim 随机数 As New Random '定义随机数对象
             ' Random.Next excludes its upper bound, so a 1040 px high working area gives Y in
             ' 100..939. Below 200 px the range is invalid and Next throws, which the outer Catch
             ' reports.
-            rondeInt = rondeRandom.Next(100, Screen.PrimaryScreen.WorkingArea.Height - 100)
-            rondeIntX = rondeRandom.Next(100, Screen.PrimaryScreen.WorkingArea.Width - 100)
-            Dim temppoint As String = rondeIntX & "," & rondeInt
+            随机Y = 随机数.Next(100, Screen.PrimaryScreen.WorkingArea.Height - 100)
+            随机X = 随机数.Next(100, Screen.PrimaryScreen.WorkingArea.Width - 100)
+            Dim temppoint As String = 随机X & "," & 随机Y
             ' The placeholder means nothing was picked. The background then falls back to the form
             ' colour as hex, and the text colour stays empty.
             If Me.ComboBox1背景颜色选择.Text.Trim = "选择颜色.." Then
@@ -111,22 +106,22 @@ Public Class 便签纸
                 End Using
                 Call 刷新便签纸()
                 If Me.CheckBox1嵌入桌面.Checked = True Then
-                    Dim FormX1 As New 嵌入桌面便签纸
+                    Dim 桌面便签 As New 嵌入桌面便签纸
                     ' Takes the highest id as the row just inserted, so this relies on ids only
-                    ' growing. With no rows, FormX1.便签id keeps its default.
+                    ' growing. With no rows, 桌面便签.便签id keeps its default.
                     Dim dt1 As DataTable = 数据库连接串.DataTable("Select * from 便签纸  order by id desc ")
                     If dt1.Rows.Count > 0 Then
-                        FormX1.便签id = dt1.Rows(0).Item("id")
+                        桌面便签.便签id = dt1.Rows(0).Item("id")
                     End If
-                    FormX1.背景 = 十六进制颜色.HexToRGB(tempBackColor)
-                    FormX1.字体 = 十六进制颜色.HexToRGB(tempforecolor)
-                    FormX1.背景1 = tempBackColor
-                    FormX1.字体1 = tempforecolor
-                    FormX1.Label1时间.Text = Now
-                    FormX1.内容 = tempContent
-                    FormX1.针头 = Me.ComboBox1便签针头.SelectedIndex
-                    便签总数组.Add(FormX1)
-                    FormX1.Show()
+                    桌面便签.背景 = 十六进制颜色.HexToRGB(tempBackColor)
+                    桌面便签.字体 = 十六进制颜色.HexToRGB(tempforecolor)
+                    桌面便签.背景1 = tempBackColor
+                    桌面便签.字体1 = tempforecolor
+                    桌面便签.Label1时间.Text = Now
+                    桌面便签.内容 = tempContent
+                    桌面便签.针头 = Me.ComboBox1便签针头.SelectedIndex
+                    便签总数组.Add(桌面便签)
+                    桌面便签.Show()
                 End If
                 ' Resets the form for the next note. 嵌入桌面 ends unchecked, although the designer
                 ' starts it checked.
@@ -154,30 +149,30 @@ Public Class 便签纸
                 ' upper bound was fixed at entry. With 嵌入桌面 checked a new window is shown
                 ' whether or not one was open.
                 For i As Integer = 0 To 便签总数组.Count - 1
-                    Dim itm As Object = 便签总数组(i)
+                    Dim itm As 嵌入桌面便签纸 = 便签总数组(i)
                     ' Windows whose id is still 0 never match a saved note.
-                    If CType(itm, 嵌入桌面便签纸).便签id > 0 Then
-                        If CType(itm, 嵌入桌面便签纸).便签id = Me.便签id Then
-                            CType(itm, 嵌入桌面便签纸).Dispose() 'Mono 不关闭模态对话框期间被禁用的窗口，Close 无效
+                    If itm.便签id > 0 Then
+                        If itm.便签id = Me.便签id Then
+                            itm.Dispose() 'Mono 不关闭模态对话框期间被禁用的窗口，Close 无效
                             便签总数组.RemoveAt(i)
                             Exit For
                         End If
                     End If
                 Next
                 If Me.CheckBox1嵌入桌面.Checked = True Then
-                    Dim FormX1 As New 嵌入桌面便签纸
-                    FormX1.便签id = Me.便签id
-                    FormX1.背景 = 十六进制颜色.HexToRGB(tempBackColor)
-                    FormX1.字体 = 十六进制颜色.HexToRGB(tempforecolor)
-                    FormX1.背景1 = tempBackColor
-                    FormX1.字体1 = tempforecolor
-                    FormX1.Label1时间.Text = Now
-                    FormX1.内容 = tempContent
-                    FormX1.针头 = Me.ComboBox1便签针头.SelectedIndex
-                    FormX1.位置X = 坐标X
-                    FormX1.位置Y = 坐标Y
-                    便签总数组.Add(FormX1)
-                    FormX1.Show()
+                    Dim 桌面便签 As New 嵌入桌面便签纸
+                    桌面便签.便签id = Me.便签id
+                    桌面便签.背景 = 十六进制颜色.HexToRGB(tempBackColor)
+                    桌面便签.字体 = 十六进制颜色.HexToRGB(tempforecolor)
+                    桌面便签.背景1 = tempBackColor
+                    桌面便签.字体1 = tempforecolor
+                    桌面便签.Label1时间.Text = Now
+                    桌面便签.内容 = tempContent
+                    桌面便签.针头 = Me.ComboBox1便签针头.SelectedIndex
+                    桌面便签.位置X = 坐标X
+                    桌面便签.位置Y = 坐标Y
+                    便签总数组.Add(桌面便签)
+                    桌面便签.Show()
                 End If
                 ' Only edit mode closes the form. Add mode stays open for further notes.
                 Me.Close()

@@ -35,14 +35,13 @@ Public Class 收藏夹
          db.ConnectionString = 数据库.数据库链接串 & Application.StartupPath & 数据库.剑儿工作通主库
          db.Open()
          '向表中增加信息.
-         Dim daka As OleDbCommand
-         daka = New OleDbCommand("insert into [快捷网址](排序ID,标题,网址,所属小组,分类,日期)values(@排序ID,@标题,@网址,'文件','所有','" & Now.Date & "')", db) '插入命令.
+         Dim cmd As New OleDbCommand("insert into [快捷网址](排序ID,标题,网址,所属小组,分类,日期)values(@排序ID,@标题,@网址,'文件','所有','" & Now.Date & "')", db) '插入命令.
          ' OleDb binds parameters by position, not by name, so they must be added in SQL
          ' placeholder order.
-         daka.Parameters.AddWithValue("@排序ID", Me.TextBox1排序.Text.Trim)
-         daka.Parameters.AddWithValue("@标题", Me.TextBox1名称.Text.Trim)
-         daka.Parameters.AddWithValue("@网址", Me.TextBox1网址.Text.Trim)
-         daka.ExecuteNonQuery()
+         cmd.Parameters.AddWithValue("@排序ID", Me.TextBox1排序.Text.Trim)
+         cmd.Parameters.AddWithValue("@标题", Me.TextBox1名称.Text.Trim)
+         cmd.Parameters.AddWithValue("@网址", Me.TextBox1网址.Text.Trim)
+         cmd.ExecuteNonQuery()
          End Using
 
          '刷新快捷网址菜单.
@@ -74,15 +73,14 @@ Public Class 收藏夹
          Using db As New System.Data.OleDb.OleDbConnection
          db.ConnectionString = 其它.其它.GetConnectionString
          db.Open()
-         Dim daka As OleDbCommand
-         daka = New OleDbCommand("UPDATE [快捷网址] SET 标题=@标题,网址=@网址,排序ID=@排序ID WHERE ID=@ID", db) '更新命令.
+         Dim cmd As New OleDbCommand("UPDATE [快捷网址] SET 标题=@标题,网址=@网址,排序ID=@排序ID WHERE ID=@ID", db) '更新命令.
          ' Added in SET then WHERE order, since binding is positional.
-         daka.Parameters.AddWithValue("@标题", Me.TextBox1名称.Text.Trim)
-         daka.Parameters.AddWithValue("@网址", Me.TextBox1网址.Text.Trim)
-         daka.Parameters.AddWithValue("@排序ID", Me.TextBox1排序.Text.Trim)
+         cmd.Parameters.AddWithValue("@标题", Me.TextBox1名称.Text.Trim)
+         cmd.Parameters.AddWithValue("@网址", Me.TextBox1网址.Text.Trim)
+         cmd.Parameters.AddWithValue("@排序ID", Me.TextBox1排序.Text.Trim)
          ' The button Tag must hold the ID of the row being edited.
-         daka.Parameters.AddWithValue("@ID", Me.Button1确定添加.Tag)
-         daka.ExecuteNonQuery()
+         cmd.Parameters.AddWithValue("@ID", Me.Button1确定添加.Tag)
+         cmd.ExecuteNonQuery()
          End Using
 
 

@@ -7,7 +7,7 @@ Public Class 日程提醒
         End Try
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub 日程提醒_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             Me.Top = 公共模块.屏幕高度 - Me.Height
             Me.Left = 公共模块.屏幕宽度 - Me.Width
@@ -19,8 +19,8 @@ Public Class 日程提醒
         Catch ex As Exception
         End Try
     End Sub
-    Dim cjsl As Integer = 10 '倒计时10秒
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1详细.Click
+    Dim 倒计时 As Integer = 10 '倒计时10秒
+    Private Sub Button1详细_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1详细.Click
         Try
             Dim _日程 As New 日程
             ' A Tag that is not numeric throws here, and the catch leaves the click silently doing
@@ -39,11 +39,11 @@ Public Class 日程提醒
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             If CheckBox1自动关闭.Checked Then
-                cjsl = cjsl - 1
-                If cjsl = 0 Then
+                倒计时 = 倒计时 - 1
+                If 倒计时 = 0 Then
                     Me.Close()
                 Else
-                    Label1.Text = cjsl & "秒后关闭窗体"
+                    Label1.Text = 倒计时 & "秒后关闭窗体"
                 End If
             Else
                 Timer1.Enabled = False
@@ -55,8 +55,8 @@ Public Class 日程提醒
 
     Private Sub Label1提醒内容_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Label1提醒内容.LinkClicked
         Try
-            ' Nothing is passed because Button1_Click uses neither argument.
-            Button1_Click(Nothing, Nothing)
+            ' Nothing is passed because Button1详细_Click uses neither argument.
+            Button1详细_Click(Nothing, Nothing)
         Catch ex As Exception
 
         End Try
