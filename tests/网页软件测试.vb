@@ -3,12 +3,7 @@ Imports System.Reflection
 Public Class 网页软件测试
     Inherits 测试环境
 
-    '照程序的样子引发控件的受保护事件（Mono 没有网页引擎，NewWindow 不会自己发生）
-    Private Shared Sub 引发(ByVal 控件 As Control, ByVal 方法 As String, ByVal 参数 As Object)
-        控件.GetType().GetMethod(方法, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(控件, {参数})
-    End Sub
-
-    '点收藏夹页面上的链接：状态栏文字（前 6 个字符被程序去掉）是链接地址
+    '点收藏夹页面上的链接：状态栏文字（前 6 个字符被程序去掉）是链接地址；Mono 没有网页引擎，NewWindow 由测试引发
     Private Sub 点链接(ByVal 地址 As String)
         GetType(WebBrowserBase).GetField("status", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(主窗口.WebBrowser2网址收藏夹, "快捷方式: " & 地址)
         引发(主窗口.WebBrowser2网址收藏夹, "OnNewWindow", New ComponentModel.CancelEventArgs)
