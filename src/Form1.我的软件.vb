@@ -64,7 +64,7 @@ Partial Public Class Form1
                     ' Trim also strips stray line-break characters left around each entry by the
                     ' split, and turns the trailing empty entry into "", which the check below
                     ' skips.
-                    Dim 路径 As String = 行们(i).ToString.Trim
+                    Dim 路径 As String = 行们(i).Trim
                     Dim shortCut As Object = Nothing
                     ' A path ending in ".lnk" is treated as a shortcut and resolved through the
                     ' Windows Script Host.
